@@ -1,0 +1,4 @@
+Partial Class Agenda
+    Inherits System.Windows.Forms.Form
+
+End Class
