@@ -1,0 +1,71 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class IntrodutorMTC
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lbTrat = New System.Windows.Forms.Label
+        Me.TextBoxTratamento = New System.Windows.Forms.TextBox
+        Me.SuspendLayout()
+        '
+        'lbTrat
+        '
+        Me.lbTrat.AutoSize = True
+        Me.lbTrat.Location = New System.Drawing.Point(600, 8)
+        Me.lbTrat.Name = "lbTrat"
+        Me.lbTrat.Size = New System.Drawing.Size(63, 13)
+        Me.lbTrat.TabIndex = 20
+        Me.lbTrat.Text = "Tratamento"
+        Me.lbTrat.Visible = False
+        '
+        'TextBoxTratamento
+        '
+        Me.TextBoxTratamento.BackColor = System.Drawing.Color.White
+        Me.TextBoxTratamento.Location = New System.Drawing.Point(600, 26)
+        Me.TextBoxTratamento.Multiline = True
+        Me.TextBoxTratamento.Name = "TextBoxTratamento"
+        Me.TextBoxTratamento.ReadOnly = True
+        Me.TextBoxTratamento.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBoxTratamento.Size = New System.Drawing.Size(392, 100)
+        Me.TextBoxTratamento.TabIndex = 21
+        Me.TextBoxTratamento.Visible = False
+        '
+        'IntrodutorMTC
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1002, 136)
+        Me.Controls.Add(Me.TextBoxTratamento)
+        Me.Controls.Add(Me.lbTrat)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "IntrodutorMTC"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Location = New System.Drawing.Point(0, 0)
+        Me.Text = "ATLAS MTC"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lbTrat As System.Windows.Forms.Label
+    Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+End Class

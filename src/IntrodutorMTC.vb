@@ -1,0 +1,3 @@
+Public Class IntrodutorMTC
+
+End Class
