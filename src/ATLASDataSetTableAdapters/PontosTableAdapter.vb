@@ -1,9 +1,9 @@
 Imports System.Data.OleDb
 Imports System.Runtime.InteropServices
-Imports ATLAS.ATLASDataSetTableAdapters
+Imports ATLAS.welreVelv2DataSetTableAdapters
 Imports System.ComponentModel
 Imports System.CodeDom.Compiler
-Namespace ATLASDataSetTableAdapters
+Namespace welreVelv2DataSetTableAdapters
 	''' <summary>
 	''' Reads and writes the Pontos table through one OleDbDataAdapter. The connection, adapter and
 	''' SELECT command are all created lazily on first use.
@@ -141,13 +141,15 @@ Namespace ATLASDataSetTableAdapters
 			tableMapping.ColumnMappings.Add("Código", "Código")
 			tableMapping.ColumnMappings.Add("Ponto", "Ponto")
 			tableMapping.ColumnMappings.Add("NomeChines", "NomeChines")
+			tableMapping.ColumnMappings.Add("FigDOG", "FigDOG")
 			tableMapping.ColumnMappings.Add("FiguraPonto", "FiguraPonto")
 			tableMapping.ColumnMappings.Add("Localização", "Localização")
 			tableMapping.ColumnMappings.Add("Função", "Função")
-			tableMapping.ColumnMappings.Add("Caract1", "Caract1")
-			tableMapping.ColumnMappings.Add("Caract2", "Caract2")
-			tableMapping.ColumnMappings.Add("Caract3", "Caract3")
-			tableMapping.ColumnMappings.Add("Caract4", "Caract4")
+			tableMapping.ColumnMappings.Add("FigCAT", "FigCAT")
+			tableMapping.ColumnMappings.Add("LocalPET", "LocalPET")
+			tableMapping.ColumnMappings.Add("FunçãoPET", "FunçãoPET")
+			tableMapping.ColumnMappings.Add("InserçãoPET", "InserçãoPET")
+			tableMapping.ColumnMappings.Add("ObsPET", "ObsPET")
 			tableMapping.ColumnMappings.Add("Obs1", "Obs1")
 			tableMapping.ColumnMappings.Add("Obs2", "Obs2")
 			tableMapping.ColumnMappings.Add("Obs3", "Obs3")
@@ -176,17 +178,22 @@ Namespace ATLASDataSetTableAdapters
 			Me._adapter.InsertCommand = New OleDbCommand()
 			Me._adapter.InsertCommand.Connection = Me.Connection
 			' Código is not in the column list, so its value is never taken from the row on
-			' insert. Caract1 to Caract4 are read by the SELECT but are neither inserted nor
-			' updated here, so edits to them in the DataTable are not saved.
-			Me._adapter.InsertCommand.CommandText = "INSERT INTO `Pontos` (`Ponto`, `NomeChines`, `FiguraPonto`, `Localização`, `Função`, `Obs1`, `Obs2`, `Obs3`, `Obs4`, `Cód meridiano`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+			' insert.
+			Me._adapter.InsertCommand.CommandText = "INSERT INTO `Pontos` (`Ponto`, `NomeChines`, `FigDOG`, `FiguraPonto`, `Localização`, `Função`, `FigCAT`, `LocalPET`, `FunçãoPET`, `InserçãoPET`, `ObsPET`, `Obs1`, `Obs2`, `Obs3`, `Obs4`, `Cód meridiano`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
 			Me._adapter.InsertCommand.CommandType = CommandType.Text
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Ponto", OleDbType.VarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Ponto", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("NomeChines", OleDbType.VarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "NomeChines", DataRowVersion.Current, False, Nothing))
 			' A size of 0 lets the size be taken from the value supplied. LongVarBinary carries
 			' the figure bytes, and LongVarWChar carries the long text columns.
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("FigDOG", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FigDOG", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("FiguraPonto", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FiguraPonto", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Localização", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Localização", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Função", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Função", DataRowVersion.Current, False, Nothing))
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("FigCAT", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FigCAT", DataRowVersion.Current, False, Nothing))
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("LocalPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "LocalPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("FunçãoPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FunçãoPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("InserçãoPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "InserçãoPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("ObsPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ObsPET", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Obs1", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs1", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Obs2", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs2", DataRowVersion.Current, False, Nothing))
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Obs3", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs3", DataRowVersion.Current, False, Nothing))
@@ -194,16 +201,22 @@ Namespace ATLASDataSetTableAdapters
 			Me._adapter.InsertCommand.Parameters.Add(New OleDbParameter("Cód_meridiano", OleDbType.[Integer], 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Cód meridiano", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand = New OleDbCommand()
 			Me._adapter.UpdateCommand.Connection = Me.Connection
-			' The first ten ? marks are the new values and the last seven are the concurrency
-			' check, which is the same as in DeleteCommand. UpdateCommand parameters 10 to 16 must
+			' The first sixteen ? marks are the new values and the last seven are the concurrency
+			' check, which is the same as in DeleteCommand. UpdateCommand parameters 16 to 22 must
 			' stay in this order for Update(...) to bind them correctly.
-			Me._adapter.UpdateCommand.CommandText = "UPDATE `Pontos` SET `Ponto` = ?, `NomeChines` = ?, `FiguraPonto` = ?, `Localização` = ?, `Função` = ?, `Obs1` = ?, `Obs2` = ?, `Obs3` = ?, `Obs4` = ?, `Cód meridiano` = ? WHERE ((`Código` = ?) AND ((? = 1 AND `Ponto` IS NULL) OR (`Ponto` = ?)) AND ((? = 1 AND `NomeChines` IS NULL) OR (`NomeChines` = ?)) AND ((? = 1 AND `Cód meridiano` IS NULL) OR (`Cód meridiano` = ?)))"
+			Me._adapter.UpdateCommand.CommandText = "UPDATE `Pontos` SET `Ponto` = ?, `NomeChines` = ?, `FigDOG` = ?, `FiguraPonto` = ?, `Localização` = ?, `Função` = ?, `FigCAT` = ?, `LocalPET` = ?, `FunçãoPET` = ?, `InserçãoPET` = ?, `ObsPET` = ?, `Obs1` = ?, `Obs2` = ?, `Obs3` = ?, `Obs4` = ?, `Cód meridiano` = ? WHERE ((`Código` = ?) AND ((? = 1 AND `Ponto` IS NULL) OR (`Ponto` = ?)) AND ((? = 1 AND `NomeChines` IS NULL) OR (`NomeChines` = ?)) AND ((? = 1 AND `Cód meridiano` IS NULL) OR (`Cód meridiano` = ?)))"
 			Me._adapter.UpdateCommand.CommandType = CommandType.Text
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Ponto", OleDbType.VarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Ponto", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("NomeChines", OleDbType.VarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "NomeChines", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("FigDOG", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FigDOG", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("FiguraPonto", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FiguraPonto", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Localização", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Localização", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Função", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Função", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("FigCAT", OleDbType.LongVarBinary, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FigCAT", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("LocalPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "LocalPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("FunçãoPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "FunçãoPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("InserçãoPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "InserçãoPET", DataRowVersion.Current, False, Nothing))
+			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("ObsPET", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "ObsPET", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Obs1", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs1", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Obs2", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs2", DataRowVersion.Current, False, Nothing))
 			Me._adapter.UpdateCommand.Parameters.Add(New OleDbParameter("Obs3", OleDbType.LongVarWChar, 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "Obs3", DataRowVersion.Current, False, Nothing))
@@ -236,7 +249,7 @@ Namespace ATLASDataSetTableAdapters
 			Me._commandCollection(0).Connection = Me.Connection
 			' Brackets are needed for the column name containing a space. The write commands quote
 			' names with backticks instead.
-			Me._commandCollection(0).CommandText = "SELECT Código, Ponto, NomeChines, FiguraPonto, Localização, Função, Caract1, Caract2, Caract3, Caract4, Obs1, Obs2, Obs3, Obs4, [Cód meridiano] FROM Pontos"
+			Me._commandCollection(0).CommandText = "SELECT Código, Ponto, NomeChines, FigDOG, FiguraPonto, Localização, Função, FigCAT, LocalPET, FunçãoPET, InserçãoPET, ObsPET, Obs1, Obs2, Obs3, Obs4, [Cód meridiano] FROM Pontos"
 			Me._commandCollection(0).CommandType = CommandType.Text
 		End Sub
 
@@ -244,7 +257,7 @@ Namespace ATLASDataSetTableAdapters
 		 DataObjectMethod(DataObjectMethodType.Fill, True), _
 		 Design.HelpKeyword("vs.data.TableAdapter"), _
 		 GeneratedCode("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-		Public Overridable Function Fill(ByVal dataTable As ATLASDataSet.PontosDataTable) As Integer
+		Public Overridable Function Fill(ByVal dataTable As welreVelv2DataSet.PontosDataTable) As Integer
 			' SelectCommand is set on every call because the adapter does not receive it in
 			' InitAdapter.
 			Me.Adapter.SelectCommand = Me.CommandCollection(0)
@@ -262,10 +275,10 @@ Namespace ATLASDataSetTableAdapters
 		 DataObjectMethod(DataObjectMethodType.[Select], True), _
 		 GeneratedCode("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
 		 DebuggerNonUserCode()> _
-		Public Overridable Function GetData() As ATLASDataSet.PontosDataTable
+		Public Overridable Function GetData() As welreVelv2DataSet.PontosDataTable
 			Me.Adapter.SelectCommand = Me.CommandCollection(0)
 			' A new table is built on each call, so earlier results are not shared or reused.
-			Dim dataTable As ATLASDataSet.PontosDataTable = New ATLASDataSet.PontosDataTable()
+			Dim dataTable As welreVelv2DataSet.PontosDataTable = New welreVelv2DataSet.PontosDataTable()
 			Me.Adapter.Fill(dataTable)
 			Return dataTable
 		End Function
@@ -273,7 +286,7 @@ Namespace ATLASDataSetTableAdapters
 		<DebuggerNonUserCode(), _
 		 Design.HelpKeyword("vs.data.TableAdapter"), _
 		 GeneratedCode("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-		Public Overridable Overloads Function Update(ByVal dataTable As ATLASDataSet.PontosDataTable) As Integer
+		Public Overridable Overloads Function Update(ByVal dataTable As welreVelv2DataSet.PontosDataTable) As Integer
 			' The adapter runs InsertCommand, UpdateCommand or DeleteCommand for each row
 			' according to its RowState. A row whose concurrency check matches nothing makes the
 			' adapter raise a concurrency error.
@@ -283,7 +296,7 @@ Namespace ATLASDataSetTableAdapters
 		<DebuggerNonUserCode(), _
 		 Design.HelpKeyword("vs.data.TableAdapter"), _
 		 GeneratedCode("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-		Public Overridable Overloads Function Update(ByVal dataSet As ATLASDataSet) As Integer
+		Public Overridable Overloads Function Update(ByVal dataSet As welreVelv2DataSet) As Integer
 			Return Me.Adapter.Update(dataSet, "Pontos")
 		End Function
 
@@ -358,7 +371,7 @@ Namespace ATLASDataSetTableAdapters
 		 DebuggerNonUserCode(), _
 		 DataObjectMethod(DataObjectMethodType.Insert, True), _
 		 Design.HelpKeyword("vs.data.TableAdapter")> _
-		Public Overridable Overloads Function Insert(ByVal Ponto As String, ByVal NomeChines As String, ByVal FiguraPonto() As Byte, ByVal Localização As String, ByVal Função As String, ByVal Obs1 As String, ByVal Obs2 As String, ByVal Obs3 As String, ByVal Obs4 As String, ByVal Cód_meridiano As Nullable(Of Integer)) As Integer
+		Public Overridable Overloads Function Insert(ByVal Ponto As String, ByVal NomeChines As String, ByVal FigDOG() As Byte, ByVal FiguraPonto() As Byte, ByVal Localização As String, ByVal Função As String, ByVal FigCAT() As Byte, ByVal LocalPET As String, ByVal FunçãoPET As String, ByVal InserçãoPET As String, ByVal ObsPET As String, ByVal Obs1 As String, ByVal Obs2 As String, ByVal Obs3 As String, ByVal Obs4 As String, ByVal Cód_meridiano As Nullable(Of Integer)) As Integer
 			If (Ponto Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(0).Value = DBNull.Value
 			Else
@@ -369,47 +382,77 @@ Namespace ATLASDataSetTableAdapters
 			Else
 				Me.Adapter.InsertCommand.Parameters(1).Value = CType(NomeChines, String)
 			End If
-			If (FiguraPonto Is Nothing) Then
+			If (FigDOG Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(2).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(2).Value = CType(FiguraPonto, Byte())
+				Me.Adapter.InsertCommand.Parameters(2).Value = CType(FigDOG, Byte())
 			End If
-			If (Localização Is Nothing) Then
+			If (FiguraPonto Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(3).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(3).Value = CType(Localização, String)
+				Me.Adapter.InsertCommand.Parameters(3).Value = CType(FiguraPonto, Byte())
 			End If
-			If (Função Is Nothing) Then
+			If (Localização Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(4).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(4).Value = CType(Função, String)
+				Me.Adapter.InsertCommand.Parameters(4).Value = CType(Localização, String)
 			End If
-			If (Obs1 Is Nothing) Then
+			If (Função Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(5).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(5).Value = CType(Obs1, String)
+				Me.Adapter.InsertCommand.Parameters(5).Value = CType(Função, String)
 			End If
-			If (Obs2 Is Nothing) Then
+			If (FigCAT Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(6).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(6).Value = CType(Obs2, String)
+				Me.Adapter.InsertCommand.Parameters(6).Value = CType(FigCAT, Byte())
 			End If
-			If (Obs3 Is Nothing) Then
+			If (LocalPET Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(7).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(7).Value = CType(Obs3, String)
+				Me.Adapter.InsertCommand.Parameters(7).Value = CType(LocalPET, String)
 			End If
-			If (Obs4 Is Nothing) Then
+			If (FunçãoPET Is Nothing) Then
 				Me.Adapter.InsertCommand.Parameters(8).Value = DBNull.Value
 			Else
-				Me.Adapter.InsertCommand.Parameters(8).Value = CType(Obs4, String)
+				Me.Adapter.InsertCommand.Parameters(8).Value = CType(FunçãoPET, String)
+			End If
+			If (InserçãoPET Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(9).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(9).Value = CType(InserçãoPET, String)
+			End If
+			If (ObsPET Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(10).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(10).Value = CType(ObsPET, String)
+			End If
+			If (Obs1 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(11).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(11).Value = CType(Obs1, String)
+			End If
+			If (Obs2 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(12).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(12).Value = CType(Obs2, String)
+			End If
+			If (Obs3 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(13).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(13).Value = CType(Obs3, String)
+			End If
+			If (Obs4 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(14).Value = DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(14).Value = CType(Obs4, String)
 			End If
 			' An empty Nullable is stored as null, and a value that is present is stored as the
 			' integer itself.
 			If (Cód_meridiano.HasValue = True) Then
-				Me.Adapter.InsertCommand.Parameters(9).Value = CType(Cód_meridiano.Value, Integer)
+				Me.Adapter.InsertCommand.Parameters(15).Value = CType(Cód_meridiano.Value, Integer)
 			Else
-				Me.Adapter.InsertCommand.Parameters(9).Value = DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(15).Value = DBNull.Value
 			End If
 			' The connection is opened only when it is not already open, and it is closed
 			' afterwards only if it was Closed before this call.
@@ -433,7 +476,7 @@ Namespace ATLASDataSetTableAdapters
 		 GeneratedCode("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
 		 Design.HelpKeyword("vs.data.TableAdapter"), _
 		 DebuggerNonUserCode()> _
-		Public Overridable Overloads Function Update(ByVal Ponto As String, ByVal NomeChines As String, ByVal FiguraPonto() As Byte, ByVal Localização As String, ByVal Função As String, ByVal Obs1 As String, ByVal Obs2 As String, ByVal Obs3 As String, ByVal Obs4 As String, ByVal Cód_meridiano As Nullable(Of Integer), ByVal Original_Código As Integer, ByVal Original_Ponto As String, ByVal Original_NomeChines As String, ByVal Original_Cód_meridiano As Nullable(Of Integer)) As Integer
+		Public Overridable Overloads Function Update(ByVal Ponto As String, ByVal NomeChines As String, ByVal FigDOG() As Byte, ByVal FiguraPonto() As Byte, ByVal Localização As String, ByVal Função As String, ByVal FigCAT() As Byte, ByVal LocalPET As String, ByVal FunçãoPET As String, ByVal InserçãoPET As String, ByVal ObsPET As String, ByVal Obs1 As String, ByVal Obs2 As String, ByVal Obs3 As String, ByVal Obs4 As String, ByVal Cód_meridiano As Nullable(Of Integer), ByVal Original_Código As Integer, ByVal Original_Ponto As String, ByVal Original_NomeChines As String, ByVal Original_Cód_meridiano As Nullable(Of Integer)) As Integer
 			' Nothing for a reference argument, or an empty Nullable, is sent as DBNull, so the
 			' column is set to null rather than left unchanged. Every column in the SET list is
 			' overwritten on each call.
@@ -447,69 +490,99 @@ Namespace ATLASDataSetTableAdapters
 			Else
 				Me.Adapter.UpdateCommand.Parameters(1).Value = CType(NomeChines, String)
 			End If
-			If (FiguraPonto Is Nothing) Then
+			If (FigDOG Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(2).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(2).Value = CType(FiguraPonto, Byte())
+				Me.Adapter.UpdateCommand.Parameters(2).Value = CType(FigDOG, Byte())
 			End If
-			If (Localização Is Nothing) Then
+			If (FiguraPonto Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(3).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Localização, String)
+				Me.Adapter.UpdateCommand.Parameters(3).Value = CType(FiguraPonto, Byte())
 			End If
-			If (Função Is Nothing) Then
+			If (Localização Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(4).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Função, String)
+				Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Localização, String)
 			End If
-			If (Obs1 Is Nothing) Then
+			If (Função Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(5).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Obs1, String)
+				Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Função, String)
 			End If
-			If (Obs2 Is Nothing) Then
+			If (FigCAT Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(6).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Obs2, String)
+				Me.Adapter.UpdateCommand.Parameters(6).Value = CType(FigCAT, Byte())
 			End If
-			If (Obs3 Is Nothing) Then
+			If (LocalPET Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(7).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Obs3, String)
+				Me.Adapter.UpdateCommand.Parameters(7).Value = CType(LocalPET, String)
 			End If
-			If (Obs4 Is Nothing) Then
+			If (FunçãoPET Is Nothing) Then
 				Me.Adapter.UpdateCommand.Parameters(8).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Obs4, String)
+				Me.Adapter.UpdateCommand.Parameters(8).Value = CType(FunçãoPET, String)
+			End If
+			If (InserçãoPET Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(9).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(9).Value = CType(InserçãoPET, String)
+			End If
+			If (ObsPET Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(10).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(10).Value = CType(ObsPET, String)
+			End If
+			If (Obs1 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(11).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Obs1, String)
+			End If
+			If (Obs2 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(12).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Obs2, String)
+			End If
+			If (Obs3 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(13).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Obs3, String)
+			End If
+			If (Obs4 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(14).Value = DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Obs4, String)
 			End If
 			If (Cód_meridiano.HasValue = True) Then
-				Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Cód_meridiano.Value, Integer)
+				Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Cód_meridiano.Value, Integer)
 			Else
-				Me.Adapter.UpdateCommand.Parameters(9).Value = DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(15).Value = DBNull.Value
 			End If
 			' The Original_ arguments must be the values as last read. If any compared value
 			' differs from the stored row, nothing is updated and 0 is returned.
-			Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_Código, Integer)
+			Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Original_Código, Integer)
 			If (Original_Ponto Is Nothing) Then
-				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(1, Object)
-				Me.Adapter.UpdateCommand.Parameters(12).Value = DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(17).Value = CType(1, Object)
+				Me.Adapter.UpdateCommand.Parameters(18).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(0, Object)
-				Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Original_Ponto, String)
+				Me.Adapter.UpdateCommand.Parameters(17).Value = CType(0, Object)
+				Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Ponto, String)
 			End If
 			If (Original_NomeChines Is Nothing) Then
-				Me.Adapter.UpdateCommand.Parameters(13).Value = CType(1, Object)
-				Me.Adapter.UpdateCommand.Parameters(14).Value = DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(19).Value = CType(1, Object)
+				Me.Adapter.UpdateCommand.Parameters(20).Value = DBNull.Value
 			Else
-				Me.Adapter.UpdateCommand.Parameters(13).Value = CType(0, Object)
-				Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Original_NomeChines, String)
+				Me.Adapter.UpdateCommand.Parameters(19).Value = CType(0, Object)
+				Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_NomeChines, String)
 			End If
 			If (Original_Cód_meridiano.HasValue = True) Then
-				Me.Adapter.UpdateCommand.Parameters(15).Value = CType(0, Object)
-				Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Original_Cód_meridiano.Value, Integer)
+				Me.Adapter.UpdateCommand.Parameters(21).Value = CType(0, Object)
+				Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Cód_meridiano.Value, Integer)
 			Else
-				Me.Adapter.UpdateCommand.Parameters(15).Value = CType(1, Object)
-				Me.Adapter.UpdateCommand.Parameters(16).Value = DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(21).Value = CType(1, Object)
+				Me.Adapter.UpdateCommand.Parameters(22).Value = DBNull.Value
 			End If
 			' The connection handling is the same as in Delete: open only if needed, and close in
 			' Finally only if it started Closed.
