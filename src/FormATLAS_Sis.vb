@@ -20,9 +20,23 @@ Public Class FormATLAS_Sis
     ''' The form opens in the dog view.
     ''' </summary>
     Private Sub ATLAS_pontos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono: a bound PictureBox throws on a null figure (DBNull) instead of showing none,
+        ' and a grid draws no text in a row lower than its font, so these get a blank figure and
+        ' rows that fit.
+        For Each figura As PictureBox In New PictureBox() {Me.PictureBoxDOG, Me.PictureBoxCAT, Me.PictureBoxHOMEM}
+            figura.DataBindings("Image").NullValue = New Bitmap(1, 1)
+        Next
+        Me.MeridianoGERALDataGridView1.RowTemplate.Height = 27
+        Me.PontosDataGridView1.RowTemplate.Height = 27
         Me.PontosTableAdapter.Fill(Me.WelreVelv2DataSet.Pontos)
         Me.PontosTableAdapter.Fill(Me.WelreVelv2DataSet.Pontos)
         Me.MeridianoGERALTableAdapter.Fill(Me.WelreVelv2DataSet.MeridianoGERAL)
+        ' Under Mono, too: a BindingSource drops a relation DataMember set while its parent is still
+        ' initializing (InitializeComponent), and a grid maps its columns only when it is bound, so
+        ' both are set again here, as the designer set them.
+        Me.PontosBindingSource.DataMember = "MeridianoGERALPontos"
+        Me.PontosDataGridView1.DataSource = Nothing
+        Me.PontosDataGridView1.DataSource = Me.PontosBindingSource
         ' Setting Checked raises CheckedChanged only when the value changes, so the lines below
         ' set the dog view without relying on that event.
         Me.RadioButton2.Checked = True
