@@ -6,7 +6,8 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Runs each test as the program runs: on an STA thread of its own (so the My.Forms default
-''' instances are new), over fresh databases made from the schema scripts in a new data folder.</summary>
+''' instances are new), over fresh databases made from the schema scripts in a new data folder, with the binding converters
+''' that the program's start registers.</summary>
 Public Module Ui
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
@@ -15,6 +16,7 @@ Public Module Ui
                                     Dim folder = Path.Combine(Path.GetTempPath(), "atlas-" & Guid.NewGuid().ToString("N"))
                                     Directory.CreateDirectory(folder)
                                     AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+                                    ATLAS.MonoBindings.Register()
                                     body()
                                 Catch ex As Exception
                                     failure = ex
