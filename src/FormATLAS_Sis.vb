@@ -20,12 +20,7 @@ Public Class FormATLAS_Sis
     ''' The form opens in the dog view.
     ''' </summary>
     Private Sub ATLAS_pontos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono: a bound PictureBox throws on a null figure (DBNull) instead of showing none,
-        ' and a grid draws no text in a row lower than its font, so these get a blank figure and
-        ' rows that fit.
-        For Each figura As PictureBox In New PictureBox() {Me.PictureBoxDOG, Me.PictureBoxCAT, Me.PictureBoxHOMEM}
-            figura.DataBindings("Image").NullValue = New Bitmap(1, 1)
-        Next
+        ' Under Mono a grid draws no text in a row lower than its font, so the rows are made to fit.
         Me.MeridianoGERALDataGridView1.RowTemplate.Height = 27
         Me.PontosDataGridView1.RowTemplate.Height = 27
         Me.PontosTableAdapter.Fill(Me.WelreVelv2DataSet.Pontos)
