@@ -22,9 +22,19 @@ Partial Class IntrodutorMTC
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.btnAtlas = New System.Windows.Forms.Button
         Me.lbTrat = New System.Windows.Forms.Label
         Me.TextBoxTratamento = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
+        '
+        'btnAtlas
+        '
+        Me.btnAtlas.Location = New System.Drawing.Point(292, 20)
+        Me.btnAtlas.Name = "btnAtlas"
+        Me.btnAtlas.Size = New System.Drawing.Size(130, 40)
+        Me.btnAtlas.TabIndex = 2
+        Me.btnAtlas.Text = "Atlas"
+        Me.btnAtlas.UseVisualStyleBackColor = True
         '
         'lbTrat
         '
@@ -56,6 +66,7 @@ Partial Class IntrodutorMTC
         Me.ClientSize = New System.Drawing.Size(1002, 136)
         Me.Controls.Add(Me.TextBoxTratamento)
         Me.Controls.Add(Me.lbTrat)
+        Me.Controls.Add(Me.btnAtlas)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "IntrodutorMTC"
@@ -68,4 +79,5 @@ Partial Class IntrodutorMTC
     End Sub
     Friend WithEvents lbTrat As System.Windows.Forms.Label
     Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+    Friend WithEvents btnAtlas As System.Windows.Forms.Button
 End Class

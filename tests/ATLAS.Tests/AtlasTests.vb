@@ -2,16 +2,6 @@ Imports System.IO
 Imports ATLAS.welreVelv2DataSetTableAdapters
 
 Public Class AtlasTests
-    ''' <summary>Mono's settings provider reads the entry assembly's config, and under the runner there is none, so
-    ''' My.Settings would keep its Windows defaults: hand it the app.config values (ATLAS.Tests.dll.config) as
-    ''' ATLAS.exe reads them.</summary>
-    Public Sub New()
-        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/ATLAS.My.MySettings"), Configuration.ClientSettingsSection)
-        For Each setting As Configuration.SettingElement In section.Settings
-            ATLAS.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
-        Next
-    End Sub
-
     ''' <summary>Two meridians (P, IG) saved through the manager, then their points through PontosTableAdapter.Insert.</summary>
     Private Shared Function Seed() As Integer()
         Dim ds As New welreVelv2DataSet

@@ -17,6 +17,7 @@ Public Module Ui
                                     Directory.CreateDirectory(folder)
                                     AppDomain.CurrentDomain.SetData("DataDirectory", folder)
                                     ATLAS.MonoBindings.Register()
+                                    UseAppConfig()
                                     body()
                                 Catch ex As Exception
                                     failure = ex
@@ -30,6 +31,15 @@ Public Module Ui
         t.Start()
         t.Join()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Mono's settings provider reads the entry program's config, and under the runner that is not
+    ''' ATLAS.exe's: hand My.Settings the values of app.config (ATLAS.Tests.dll.config) as ATLAS.exe reads them.</summary>
+    Private Sub UseAppConfig()
+        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/ATLAS.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each setting As Configuration.SettingElement In section.Settings
+            ATLAS.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
     End Sub
 
     ''' <summary>The data folder of the running test.</summary>
