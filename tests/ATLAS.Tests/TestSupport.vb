@@ -6,7 +6,8 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Runs each test as the program runs: on an STA thread of its own (so the My.Forms default
-''' instances are new), over fresh databases made from the schema scripts in a new data folder.</summary>
+''' instances are new), over fresh databases made from the schema scripts in a new data folder, with the binding converters
+''' that the program's start registers.</summary>
 Public Module Ui
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
@@ -15,6 +16,8 @@ Public Module Ui
                                     Dim folder = Path.Combine(Path.GetTempPath(), "atlas-" & Guid.NewGuid().ToString("N"))
                                     Directory.CreateDirectory(folder)
                                     AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+                                    ATLAS.MonoBindings.Register()
+                                    UseAppConfig()
                                     body()
                                 Catch ex As Exception
                                     failure = ex
@@ -28,6 +31,15 @@ Public Module Ui
         t.Start()
         t.Join()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Mono's settings provider reads the entry program's config, and under the runner that is not
+    ''' ATLAS.exe's: hand My.Settings the values of app.config (ATLAS.Tests.dll.config) as ATLAS.exe reads them.</summary>
+    Private Sub UseAppConfig()
+        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/ATLAS.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each setting As Configuration.SettingElement In section.Settings
+            ATLAS.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
     End Sub
 
     ''' <summary>The data folder of the running test.</summary>
