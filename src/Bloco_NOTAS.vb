@@ -60,6 +60,8 @@ Public Class Bloco_NOTAS
         Try
             'Set Document for printing
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            ' Mono's print and preview dialogs leave their own controller on the document.
+            PrintDocument1.PrintController = New StandardPrintController
             ' The text is copied again on each print because PrintPage consumes it.
             StringToPrint = RichTextBoxNOTA.Text
             'Set Document for printing
@@ -132,6 +134,7 @@ Public Class Bloco_NOTAS
         Try
             'Set document for printing
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New StandardPrintController
             StringToPrint = RichTextBoxNOTA.Text
             'Select document to be previewed
             PrintPreviewDialog1.Document = PrintDocument1
