@@ -56,13 +56,14 @@ Public Class NotasTests
                    Dim notas = ATLAS.My.MyProject.Forms.Bloco_NOTAS
                    notas.Show()
                    notas.RichTextBoxNOTA.Text = String.Join(vbCrLf, Enumerable.Range(1, 200).Select(Function(i) "linha " & i))
-                   Dim pages = 0
+                   Dim pages = 0, ticks = 0
                    AddHandler notas.PrintDocument1.PrintPage, Sub() pages += 1
                    Using d As New Dialogs(), closer As New Answer(Function()
-                                                            If Not notas.PrintPreviewDialog1.Visible OrElse pages = 0 Then Return False
-                                                            notas.PrintPreviewDialog1.Close()
-                                                            Return True
-                                                        End Function)
+                                                                      ticks += 1
+                                                                      If Not notas.PrintPreviewDialog1.Visible OrElse (pages = 0 AndAlso ticks < 100) Then Return False
+                                                                      notas.PrintPreviewDialog1.Close()
+                                                                      Return True
+                                                                  End Function)
                        notas.btnPreview.PerformClick()
                        Assert.Empty(d.Texts)
                    End Using
