@@ -18,7 +18,7 @@ Partial Public Class Agenda
     ''' Saves the same way as the Save button. A failed save does not stop the form from closing,
     ''' because the exception is caught and nothing cancels the close.
     ''' </summary>
-    Private Sub Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             Me.Validate()
@@ -35,7 +35,7 @@ Partial Public Class Agenda
     ''' <summary>
     ''' Sala and Data are filled before the filter is set, so the filter applies to loaded rows.
     ''' </summary>
-    Private Sub Agenda_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Agenda_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.SalaTableAdapter.Fill(Me.Solvania_CADDataSet.Sala)
 
@@ -202,7 +202,7 @@ Partial Public Class Agenda
     ''' Data is refilled first so DiaLabel3 reflects stored rows. An empty DiaLabel3 is treated as
     ''' no Sala row, so one is added and saved at once, giving the group a record to edit.
     ''' </summary>
-    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
 
 
         Me.DataTableAdapter.Fill(Me.Solvania_CADDataSet.Data)
@@ -223,7 +223,7 @@ Partial Public Class Agenda
     ''' <summary>
     ''' Same steps as GroupBox1_Enter. An empty DiaLabel3 adds and saves a new Sala row.
     ''' </summary>
-    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox2.Enter
 
 
         Me.DataTableAdapter.Fill(Me.Solvania_CADDataSet.Data)

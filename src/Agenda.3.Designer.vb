@@ -1,4 +1,0 @@
-Partial Class Agenda
-    Inherits System.Windows.Forms.Form
-
-End Class
