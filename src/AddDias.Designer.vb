@@ -28,6 +28,7 @@ Partial Class AddDias
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Solvania_CADDataSet = New ATLAS.solvania_CADDataSet()
         Me.DataTableAdapter = New ATLAS.solvania_CADDataSetTableAdapters.DataTableAdapter()
+        Me.TableAdapterManager = New ATLAS.solvania_CADDataSetTableAdapters.TableAdapterManager()
         CType(Me.Solvania_CADDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -75,6 +76,15 @@ Partial Class AddDias
         '
         Me.DataTableAdapter.ClearBeforeFill = True
         '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.AtendimentosTableAdapter = Nothing
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.DataTableAdapter = Me.DataTableAdapter
+        Me.TableAdapterManager.PacientesTableAdapter = Nothing
+        Me.TableAdapterManager.SalaTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = ATLAS.solvania_CADDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
         'AddDias
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -101,4 +111,5 @@ Partial Class AddDias
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Solvania_CADDataSet As ATLAS.solvania_CADDataSet
     Friend WithEvents DataTableAdapter As ATLAS.solvania_CADDataSetTableAdapters.DataTableAdapter
+    Friend WithEvents TableAdapterManager As ATLAS.solvania_CADDataSetTableAdapters.TableAdapterManager
 End Class

@@ -16,7 +16,7 @@ Public Class AddDias
         Dim dia As Date = DiaDateTimePicker.Value.Date
         If Me.Solvania_CADDataSet.Data.FindByDia(dia) Is Nothing Then
             Me.Solvania_CADDataSet.Data.AddDataRow(dia, WeekdayName(Weekday(dia)))
-            Me.DataTableAdapter.Update(Me.Solvania_CADDataSet.Data)
+            Me.TableAdapterManager.UpdateAll(Me.Solvania_CADDataSet)
         End If
         Agenda.DataTableAdapter.Fill(Agenda.Solvania_CADDataSet.Data)
         Me.Close()

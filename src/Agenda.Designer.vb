@@ -172,7 +172,7 @@ Partial Class Agenda
         DiaLabel.Location = New System.Drawing.Point(9, 238)
         DiaLabel.Name = "DiaLabel"
         DiaLabel.Size = New System.Drawing.Size(26, 13)
-        DiaLabel.TabIndex = 1
+        DiaLabel.TabIndex = 5
         DiaLabel.Text = "Dia:"
         '
         'SemanaLabel
@@ -181,7 +181,7 @@ Partial Class Agenda
         SemanaLabel.Location = New System.Drawing.Point(9, 261)
         SemanaLabel.Name = "SemanaLabel"
         SemanaLabel.Size = New System.Drawing.Size(46, 13)
-        SemanaLabel.TabIndex = 2
+        SemanaLabel.TabIndex = 6
         SemanaLabel.Text = "Semana:"
         '
         'DiaLabel2
@@ -190,7 +190,7 @@ Partial Class Agenda
         DiaLabel2.Location = New System.Drawing.Point(9, 284)
         DiaLabel2.Name = "DiaLabel2"
         DiaLabel2.Size = New System.Drawing.Size(31, 13)
-        DiaLabel2.TabIndex = 3
+        DiaLabel2.TabIndex = 7
         DiaLabel2.Text = "Sala:"
         '
         'Label2
@@ -209,7 +209,7 @@ Partial Class Agenda
         Me.SemanaLabel1.Location = New System.Drawing.Point(70, 261)
         Me.SemanaLabel1.Name = "SemanaLabel1"
         Me.SemanaLabel1.Size = New System.Drawing.Size(166, 20)
-        Me.SemanaLabel1.TabIndex = 4
+        Me.SemanaLabel1.TabIndex = 8
         '
         'Panel3
         '
@@ -218,7 +218,7 @@ Partial Class Agenda
         Me.Panel3.Location = New System.Drawing.Point(9, 330)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Size = New System.Drawing.Size(227, 28)
-        Me.Panel3.TabIndex = 5
+        Me.Panel3.TabIndex = 9
         '
         'GroupBox2
         '
@@ -293,621 +293,621 @@ Partial Class Agenda
         Me.GroupBox2.Location = New System.Drawing.Point(245, 30)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(755, 535)
-        Me.GroupBox2.TabIndex = 6
+        Me.GroupBox2.TabIndex = 3
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Horários"
         '
         'X0700CheckBox
         '
-        Me.X0700CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0700", True))
+        Me.X0700CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0700", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0700CheckBox.Location = New System.Drawing.Point(10, 20)
         Me.X0700CheckBox.Name = "X0700CheckBox"
         Me.X0700CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0700CheckBox.TabIndex = 7
+        Me.X0700CheckBox.TabIndex = 0
         Me.X0700CheckBox.Text = "07:00"
         Me.X0700CheckBox.UseVisualStyleBackColor = True
         '
         '_07_00TextBox
         '
-        Me._07_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "07:00", True))
+        Me._07_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "07:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._07_00TextBox.Location = New System.Drawing.Point(70, 20)
         Me._07_00TextBox.Name = "_07_00TextBox"
         Me._07_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._07_00TextBox.TabIndex = 8
+        Me._07_00TextBox.TabIndex = 1
         '
         'X0730CheckBox
         '
-        Me.X0730CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0730", True))
+        Me.X0730CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0730", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0730CheckBox.Location = New System.Drawing.Point(10, 50)
         Me.X0730CheckBox.Name = "X0730CheckBox"
         Me.X0730CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0730CheckBox.TabIndex = 9
+        Me.X0730CheckBox.TabIndex = 2
         Me.X0730CheckBox.Text = "07:30"
         Me.X0730CheckBox.UseVisualStyleBackColor = True
         '
         '_07_30TextBox
         '
-        Me._07_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "07:30", True))
+        Me._07_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "07:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._07_30TextBox.Location = New System.Drawing.Point(70, 50)
         Me._07_30TextBox.Name = "_07_30TextBox"
         Me._07_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._07_30TextBox.TabIndex = 10
+        Me._07_30TextBox.TabIndex = 3
         '
         'X0800CheckBox
         '
-        Me.X0800CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0800", True))
+        Me.X0800CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0800", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0800CheckBox.Location = New System.Drawing.Point(10, 80)
         Me.X0800CheckBox.Name = "X0800CheckBox"
         Me.X0800CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0800CheckBox.TabIndex = 11
+        Me.X0800CheckBox.TabIndex = 4
         Me.X0800CheckBox.Text = "08:00"
         Me.X0800CheckBox.UseVisualStyleBackColor = True
         '
         '_08_00TextBox
         '
-        Me._08_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "08:00", True))
+        Me._08_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "08:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._08_00TextBox.Location = New System.Drawing.Point(70, 80)
         Me._08_00TextBox.Name = "_08_00TextBox"
         Me._08_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._08_00TextBox.TabIndex = 12
+        Me._08_00TextBox.TabIndex = 5
         '
         'X0830CheckBox
         '
-        Me.X0830CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0830", True))
+        Me.X0830CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0830", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0830CheckBox.Location = New System.Drawing.Point(10, 110)
         Me.X0830CheckBox.Name = "X0830CheckBox"
         Me.X0830CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0830CheckBox.TabIndex = 13
+        Me.X0830CheckBox.TabIndex = 6
         Me.X0830CheckBox.Text = "08:30"
         Me.X0830CheckBox.UseVisualStyleBackColor = True
         '
         '_08_30TextBox
         '
-        Me._08_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "08:30", True))
+        Me._08_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "08:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._08_30TextBox.Location = New System.Drawing.Point(70, 110)
         Me._08_30TextBox.Name = "_08_30TextBox"
         Me._08_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._08_30TextBox.TabIndex = 14
+        Me._08_30TextBox.TabIndex = 7
         '
         'X0900CheckBox
         '
-        Me.X0900CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0900", True))
+        Me.X0900CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0900", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0900CheckBox.Location = New System.Drawing.Point(10, 140)
         Me.X0900CheckBox.Name = "X0900CheckBox"
         Me.X0900CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0900CheckBox.TabIndex = 15
+        Me.X0900CheckBox.TabIndex = 8
         Me.X0900CheckBox.Text = "09:00"
         Me.X0900CheckBox.UseVisualStyleBackColor = True
         '
         '_09_00TextBox
         '
-        Me._09_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "09:00", True))
+        Me._09_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "09:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._09_00TextBox.Location = New System.Drawing.Point(70, 140)
         Me._09_00TextBox.Name = "_09_00TextBox"
         Me._09_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._09_00TextBox.TabIndex = 16
+        Me._09_00TextBox.TabIndex = 9
         '
         'X0930CheckBox
         '
-        Me.X0930CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0930", True))
+        Me.X0930CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0930", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0930CheckBox.Location = New System.Drawing.Point(10, 170)
         Me.X0930CheckBox.Name = "X0930CheckBox"
         Me.X0930CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0930CheckBox.TabIndex = 17
+        Me.X0930CheckBox.TabIndex = 10
         Me.X0930CheckBox.Text = "09:30"
         Me.X0930CheckBox.UseVisualStyleBackColor = True
         '
         '_09_30TextBox
         '
-        Me._09_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "09:30", True))
+        Me._09_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "09:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._09_30TextBox.Location = New System.Drawing.Point(70, 170)
         Me._09_30TextBox.Name = "_09_30TextBox"
         Me._09_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._09_30TextBox.TabIndex = 18
+        Me._09_30TextBox.TabIndex = 11
         '
         'X1000CheckBox
         '
-        Me.X1000CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1000", True))
+        Me.X1000CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1000", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1000CheckBox.Location = New System.Drawing.Point(10, 200)
         Me.X1000CheckBox.Name = "X1000CheckBox"
         Me.X1000CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1000CheckBox.TabIndex = 19
+        Me.X1000CheckBox.TabIndex = 12
         Me.X1000CheckBox.Text = "10:00"
         Me.X1000CheckBox.UseVisualStyleBackColor = True
         '
         '_10_00TextBox
         '
-        Me._10_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "10:00", True))
+        Me._10_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "10:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._10_00TextBox.Location = New System.Drawing.Point(70, 200)
         Me._10_00TextBox.Name = "_10_00TextBox"
         Me._10_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._10_00TextBox.TabIndex = 20
+        Me._10_00TextBox.TabIndex = 13
         '
         'X1030CheckBox
         '
-        Me.X1030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1030", True))
+        Me.X1030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1030", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1030CheckBox.Location = New System.Drawing.Point(10, 230)
         Me.X1030CheckBox.Name = "X1030CheckBox"
         Me.X1030CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1030CheckBox.TabIndex = 21
+        Me.X1030CheckBox.TabIndex = 14
         Me.X1030CheckBox.Text = "10:30"
         Me.X1030CheckBox.UseVisualStyleBackColor = True
         '
         '_10_30TextBox
         '
-        Me._10_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "10:30", True))
+        Me._10_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "10:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._10_30TextBox.Location = New System.Drawing.Point(70, 230)
         Me._10_30TextBox.Name = "_10_30TextBox"
         Me._10_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._10_30TextBox.TabIndex = 22
+        Me._10_30TextBox.TabIndex = 15
         '
         'X1100CheckBox
         '
-        Me.X1100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1100", True))
+        Me.X1100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1100", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1100CheckBox.Location = New System.Drawing.Point(10, 260)
         Me.X1100CheckBox.Name = "X1100CheckBox"
         Me.X1100CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1100CheckBox.TabIndex = 23
+        Me.X1100CheckBox.TabIndex = 16
         Me.X1100CheckBox.Text = "11:00"
         Me.X1100CheckBox.UseVisualStyleBackColor = True
         '
         '_11_00TextBox
         '
-        Me._11_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "11:00", True))
+        Me._11_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "11:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._11_00TextBox.Location = New System.Drawing.Point(70, 260)
         Me._11_00TextBox.Name = "_11_00TextBox"
         Me._11_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._11_00TextBox.TabIndex = 24
+        Me._11_00TextBox.TabIndex = 17
         '
         'X1130CheckBox
         '
-        Me.X1130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1130", True))
+        Me.X1130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1130", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1130CheckBox.Location = New System.Drawing.Point(10, 290)
         Me.X1130CheckBox.Name = "X1130CheckBox"
         Me.X1130CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1130CheckBox.TabIndex = 25
+        Me.X1130CheckBox.TabIndex = 18
         Me.X1130CheckBox.Text = "11:30"
         Me.X1130CheckBox.UseVisualStyleBackColor = True
         '
         '_11_30TextBox
         '
-        Me._11_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "11:30", True))
+        Me._11_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "11:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._11_30TextBox.Location = New System.Drawing.Point(70, 290)
         Me._11_30TextBox.Name = "_11_30TextBox"
         Me._11_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._11_30TextBox.TabIndex = 26
+        Me._11_30TextBox.TabIndex = 19
         '
         'X1200CheckBox
         '
-        Me.X1200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1200", True))
+        Me.X1200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1200", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1200CheckBox.Location = New System.Drawing.Point(10, 320)
         Me.X1200CheckBox.Name = "X1200CheckBox"
         Me.X1200CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1200CheckBox.TabIndex = 27
+        Me.X1200CheckBox.TabIndex = 20
         Me.X1200CheckBox.Text = "12:00"
         Me.X1200CheckBox.UseVisualStyleBackColor = True
         '
         '_12_00TextBox
         '
-        Me._12_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "12:00", True))
+        Me._12_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "12:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._12_00TextBox.Location = New System.Drawing.Point(70, 320)
         Me._12_00TextBox.Name = "_12_00TextBox"
         Me._12_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._12_00TextBox.TabIndex = 28
+        Me._12_00TextBox.TabIndex = 21
         '
         'X1230CheckBox
         '
-        Me.X1230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1230", True))
+        Me.X1230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1230", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1230CheckBox.Location = New System.Drawing.Point(10, 350)
         Me.X1230CheckBox.Name = "X1230CheckBox"
         Me.X1230CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1230CheckBox.TabIndex = 29
+        Me.X1230CheckBox.TabIndex = 22
         Me.X1230CheckBox.Text = "12:30"
         Me.X1230CheckBox.UseVisualStyleBackColor = True
         '
         '_12_30TextBox
         '
-        Me._12_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "12:30", True))
+        Me._12_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "12:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._12_30TextBox.Location = New System.Drawing.Point(70, 350)
         Me._12_30TextBox.Name = "_12_30TextBox"
         Me._12_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._12_30TextBox.TabIndex = 30
+        Me._12_30TextBox.TabIndex = 23
         '
         'X1300CheckBox
         '
-        Me.X1300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1300", True))
+        Me.X1300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1300", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1300CheckBox.Location = New System.Drawing.Point(10, 380)
         Me.X1300CheckBox.Name = "X1300CheckBox"
         Me.X1300CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1300CheckBox.TabIndex = 31
+        Me.X1300CheckBox.TabIndex = 24
         Me.X1300CheckBox.Text = "13:00"
         Me.X1300CheckBox.UseVisualStyleBackColor = True
         '
         '_13_00TextBox
         '
-        Me._13_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "13:00", True))
+        Me._13_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "13:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._13_00TextBox.Location = New System.Drawing.Point(70, 380)
         Me._13_00TextBox.Name = "_13_00TextBox"
         Me._13_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._13_00TextBox.TabIndex = 32
+        Me._13_00TextBox.TabIndex = 25
         '
         'X1330CheckBox
         '
-        Me.X1330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1330", True))
+        Me.X1330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1330", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1330CheckBox.Location = New System.Drawing.Point(10, 410)
         Me.X1330CheckBox.Name = "X1330CheckBox"
         Me.X1330CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1330CheckBox.TabIndex = 33
+        Me.X1330CheckBox.TabIndex = 26
         Me.X1330CheckBox.Text = "13:30"
         Me.X1330CheckBox.UseVisualStyleBackColor = True
         '
         '_13_30TextBox
         '
-        Me._13_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "13:30", True))
+        Me._13_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "13:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._13_30TextBox.Location = New System.Drawing.Point(70, 410)
         Me._13_30TextBox.Name = "_13_30TextBox"
         Me._13_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._13_30TextBox.TabIndex = 34
+        Me._13_30TextBox.TabIndex = 27
         '
         'X1400CheckBox
         '
-        Me.X1400CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1400", True))
+        Me.X1400CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1400", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1400CheckBox.Location = New System.Drawing.Point(10, 440)
         Me.X1400CheckBox.Name = "X1400CheckBox"
         Me.X1400CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1400CheckBox.TabIndex = 35
+        Me.X1400CheckBox.TabIndex = 28
         Me.X1400CheckBox.Text = "14:00"
         Me.X1400CheckBox.UseVisualStyleBackColor = True
         '
         '_14_00TextBox
         '
-        Me._14_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "14:00", True))
+        Me._14_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "14:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._14_00TextBox.Location = New System.Drawing.Point(70, 440)
         Me._14_00TextBox.Name = "_14_00TextBox"
         Me._14_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._14_00TextBox.TabIndex = 36
+        Me._14_00TextBox.TabIndex = 29
         '
         'X1430CheckBox
         '
-        Me.X1430CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1430", True))
+        Me.X1430CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1430", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1430CheckBox.Location = New System.Drawing.Point(10, 470)
         Me.X1430CheckBox.Name = "X1430CheckBox"
         Me.X1430CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1430CheckBox.TabIndex = 37
+        Me.X1430CheckBox.TabIndex = 30
         Me.X1430CheckBox.Text = "14:30"
         Me.X1430CheckBox.UseVisualStyleBackColor = True
         '
         '_14_30TextBox
         '
-        Me._14_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "14:30", True))
+        Me._14_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "14:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._14_30TextBox.Location = New System.Drawing.Point(70, 470)
         Me._14_30TextBox.Name = "_14_30TextBox"
         Me._14_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._14_30TextBox.TabIndex = 38
+        Me._14_30TextBox.TabIndex = 31
         '
         'X1500CheckBox
         '
-        Me.X1500CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1500", True))
+        Me.X1500CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1500", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1500CheckBox.Location = New System.Drawing.Point(10, 500)
         Me.X1500CheckBox.Name = "X1500CheckBox"
         Me.X1500CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1500CheckBox.TabIndex = 39
+        Me.X1500CheckBox.TabIndex = 32
         Me.X1500CheckBox.Text = "15:00"
         Me.X1500CheckBox.UseVisualStyleBackColor = True
         '
         '_15_00TextBox
         '
-        Me._15_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "15:00", True))
+        Me._15_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "15:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._15_00TextBox.Location = New System.Drawing.Point(70, 500)
         Me._15_00TextBox.Name = "_15_00TextBox"
         Me._15_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._15_00TextBox.TabIndex = 40
+        Me._15_00TextBox.TabIndex = 33
         '
         'X1530CheckBox
         '
-        Me.X1530CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1530", True))
+        Me.X1530CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1530", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1530CheckBox.Location = New System.Drawing.Point(385, 20)
         Me.X1530CheckBox.Name = "X1530CheckBox"
         Me.X1530CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1530CheckBox.TabIndex = 41
+        Me.X1530CheckBox.TabIndex = 34
         Me.X1530CheckBox.Text = "15:30"
         Me.X1530CheckBox.UseVisualStyleBackColor = True
         '
         '_15_30TextBox
         '
-        Me._15_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "15:30", True))
+        Me._15_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "15:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._15_30TextBox.Location = New System.Drawing.Point(445, 20)
         Me._15_30TextBox.Name = "_15_30TextBox"
         Me._15_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._15_30TextBox.TabIndex = 42
+        Me._15_30TextBox.TabIndex = 35
         '
         'X1600CheckBox
         '
-        Me.X1600CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1600", True))
+        Me.X1600CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1600", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1600CheckBox.Location = New System.Drawing.Point(385, 50)
         Me.X1600CheckBox.Name = "X1600CheckBox"
         Me.X1600CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1600CheckBox.TabIndex = 43
+        Me.X1600CheckBox.TabIndex = 36
         Me.X1600CheckBox.Text = "16:00"
         Me.X1600CheckBox.UseVisualStyleBackColor = True
         '
         '_16_00TextBox
         '
-        Me._16_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "16:00", True))
+        Me._16_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "16:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._16_00TextBox.Location = New System.Drawing.Point(445, 50)
         Me._16_00TextBox.Name = "_16_00TextBox"
         Me._16_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._16_00TextBox.TabIndex = 44
+        Me._16_00TextBox.TabIndex = 37
         '
         'X1630CheckBox
         '
-        Me.X1630CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1630", True))
+        Me.X1630CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1630", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1630CheckBox.Location = New System.Drawing.Point(385, 80)
         Me.X1630CheckBox.Name = "X1630CheckBox"
         Me.X1630CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1630CheckBox.TabIndex = 45
+        Me.X1630CheckBox.TabIndex = 38
         Me.X1630CheckBox.Text = "16:30"
         Me.X1630CheckBox.UseVisualStyleBackColor = True
         '
         '_16_30TextBox
         '
-        Me._16_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "16:30", True))
+        Me._16_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "16:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._16_30TextBox.Location = New System.Drawing.Point(445, 80)
         Me._16_30TextBox.Name = "_16_30TextBox"
         Me._16_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._16_30TextBox.TabIndex = 46
+        Me._16_30TextBox.TabIndex = 39
         '
         'X1700CheckBox
         '
-        Me.X1700CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1700", True))
+        Me.X1700CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1700", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1700CheckBox.Location = New System.Drawing.Point(385, 110)
         Me.X1700CheckBox.Name = "X1700CheckBox"
         Me.X1700CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1700CheckBox.TabIndex = 47
+        Me.X1700CheckBox.TabIndex = 40
         Me.X1700CheckBox.Text = "17:00"
         Me.X1700CheckBox.UseVisualStyleBackColor = True
         '
         '_17_00TextBox
         '
-        Me._17_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "17:00", True))
+        Me._17_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "17:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._17_00TextBox.Location = New System.Drawing.Point(445, 110)
         Me._17_00TextBox.Name = "_17_00TextBox"
         Me._17_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._17_00TextBox.TabIndex = 48
+        Me._17_00TextBox.TabIndex = 41
         '
         'X1730CheckBox
         '
-        Me.X1730CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1730", True))
+        Me.X1730CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1730", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1730CheckBox.Location = New System.Drawing.Point(385, 140)
         Me.X1730CheckBox.Name = "X1730CheckBox"
         Me.X1730CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1730CheckBox.TabIndex = 49
+        Me.X1730CheckBox.TabIndex = 42
         Me.X1730CheckBox.Text = "17:30"
         Me.X1730CheckBox.UseVisualStyleBackColor = True
         '
         '_17_30TextBox
         '
-        Me._17_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "17:30", True))
+        Me._17_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "17:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._17_30TextBox.Location = New System.Drawing.Point(445, 140)
         Me._17_30TextBox.Name = "_17_30TextBox"
         Me._17_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._17_30TextBox.TabIndex = 50
+        Me._17_30TextBox.TabIndex = 43
         '
         'X1800CheckBox
         '
-        Me.X1800CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1800", True))
+        Me.X1800CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1800", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1800CheckBox.Location = New System.Drawing.Point(385, 170)
         Me.X1800CheckBox.Name = "X1800CheckBox"
         Me.X1800CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1800CheckBox.TabIndex = 51
+        Me.X1800CheckBox.TabIndex = 44
         Me.X1800CheckBox.Text = "18:00"
         Me.X1800CheckBox.UseVisualStyleBackColor = True
         '
         '_18_00TextBox
         '
-        Me._18_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "18:00", True))
+        Me._18_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "18:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._18_00TextBox.Location = New System.Drawing.Point(445, 170)
         Me._18_00TextBox.Name = "_18_00TextBox"
         Me._18_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._18_00TextBox.TabIndex = 52
+        Me._18_00TextBox.TabIndex = 45
         '
         'X1830CheckBox
         '
-        Me.X1830CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1830", True))
+        Me.X1830CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1830", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1830CheckBox.Location = New System.Drawing.Point(385, 200)
         Me.X1830CheckBox.Name = "X1830CheckBox"
         Me.X1830CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1830CheckBox.TabIndex = 53
+        Me.X1830CheckBox.TabIndex = 46
         Me.X1830CheckBox.Text = "18:30"
         Me.X1830CheckBox.UseVisualStyleBackColor = True
         '
         '_18_30TextBox
         '
-        Me._18_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "18:30", True))
+        Me._18_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "18:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._18_30TextBox.Location = New System.Drawing.Point(445, 200)
         Me._18_30TextBox.Name = "_18_30TextBox"
         Me._18_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._18_30TextBox.TabIndex = 54
+        Me._18_30TextBox.TabIndex = 47
         '
         'X1900CheckBox
         '
-        Me.X1900CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1900", True))
+        Me.X1900CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1900", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1900CheckBox.Location = New System.Drawing.Point(385, 230)
         Me.X1900CheckBox.Name = "X1900CheckBox"
         Me.X1900CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1900CheckBox.TabIndex = 55
+        Me.X1900CheckBox.TabIndex = 48
         Me.X1900CheckBox.Text = "19:00"
         Me.X1900CheckBox.UseVisualStyleBackColor = True
         '
         '_19_00TextBox
         '
-        Me._19_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "19:00", True))
+        Me._19_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "19:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._19_00TextBox.Location = New System.Drawing.Point(445, 230)
         Me._19_00TextBox.Name = "_19_00TextBox"
         Me._19_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._19_00TextBox.TabIndex = 56
+        Me._19_00TextBox.TabIndex = 49
         '
         'X1930CheckBox
         '
-        Me.X1930CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1930", True))
+        Me.X1930CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x1930", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X1930CheckBox.Location = New System.Drawing.Point(385, 260)
         Me.X1930CheckBox.Name = "X1930CheckBox"
         Me.X1930CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X1930CheckBox.TabIndex = 57
+        Me.X1930CheckBox.TabIndex = 50
         Me.X1930CheckBox.Text = "19:30"
         Me.X1930CheckBox.UseVisualStyleBackColor = True
         '
         '_19_30TextBox
         '
-        Me._19_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "19:30", True))
+        Me._19_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "19:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._19_30TextBox.Location = New System.Drawing.Point(445, 260)
         Me._19_30TextBox.Name = "_19_30TextBox"
         Me._19_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._19_30TextBox.TabIndex = 58
+        Me._19_30TextBox.TabIndex = 51
         '
         'X2000CheckBox
         '
-        Me.X2000CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2000", True))
+        Me.X2000CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2000", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2000CheckBox.Location = New System.Drawing.Point(385, 290)
         Me.X2000CheckBox.Name = "X2000CheckBox"
         Me.X2000CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2000CheckBox.TabIndex = 59
+        Me.X2000CheckBox.TabIndex = 52
         Me.X2000CheckBox.Text = "20:00"
         Me.X2000CheckBox.UseVisualStyleBackColor = True
         '
         '_20_00TextBox
         '
-        Me._20_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "20:00", True))
+        Me._20_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "20:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._20_00TextBox.Location = New System.Drawing.Point(445, 290)
         Me._20_00TextBox.Name = "_20_00TextBox"
         Me._20_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._20_00TextBox.TabIndex = 60
+        Me._20_00TextBox.TabIndex = 53
         '
         'X2030CheckBox
         '
-        Me.X2030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2030", True))
+        Me.X2030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2030", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2030CheckBox.Location = New System.Drawing.Point(385, 320)
         Me.X2030CheckBox.Name = "X2030CheckBox"
         Me.X2030CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2030CheckBox.TabIndex = 61
+        Me.X2030CheckBox.TabIndex = 54
         Me.X2030CheckBox.Text = "20:30"
         Me.X2030CheckBox.UseVisualStyleBackColor = True
         '
         '_20_30TextBox
         '
-        Me._20_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "20:30", True))
+        Me._20_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "20:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._20_30TextBox.Location = New System.Drawing.Point(445, 320)
         Me._20_30TextBox.Name = "_20_30TextBox"
         Me._20_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._20_30TextBox.TabIndex = 62
+        Me._20_30TextBox.TabIndex = 55
         '
         'X2100CheckBox
         '
-        Me.X2100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2100", True))
+        Me.X2100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2100", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2100CheckBox.Location = New System.Drawing.Point(385, 350)
         Me.X2100CheckBox.Name = "X2100CheckBox"
         Me.X2100CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2100CheckBox.TabIndex = 63
+        Me.X2100CheckBox.TabIndex = 56
         Me.X2100CheckBox.Text = "21:00"
         Me.X2100CheckBox.UseVisualStyleBackColor = True
         '
         '_21_00TextBox
         '
-        Me._21_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "21:00", True))
+        Me._21_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "21:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._21_00TextBox.Location = New System.Drawing.Point(445, 350)
         Me._21_00TextBox.Name = "_21_00TextBox"
         Me._21_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._21_00TextBox.TabIndex = 64
+        Me._21_00TextBox.TabIndex = 57
         '
         'X2130CheckBox
         '
-        Me.X2130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2130", True))
+        Me.X2130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2130", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2130CheckBox.Location = New System.Drawing.Point(385, 380)
         Me.X2130CheckBox.Name = "X2130CheckBox"
         Me.X2130CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2130CheckBox.TabIndex = 65
+        Me.X2130CheckBox.TabIndex = 58
         Me.X2130CheckBox.Text = "21:30"
         Me.X2130CheckBox.UseVisualStyleBackColor = True
         '
         '_21_30TextBox
         '
-        Me._21_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "21:30", True))
+        Me._21_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "21:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._21_30TextBox.Location = New System.Drawing.Point(445, 380)
         Me._21_30TextBox.Name = "_21_30TextBox"
         Me._21_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._21_30TextBox.TabIndex = 66
+        Me._21_30TextBox.TabIndex = 59
         '
         'X2200CheckBox
         '
-        Me.X2200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2200", True))
+        Me.X2200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2200", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2200CheckBox.Location = New System.Drawing.Point(385, 410)
         Me.X2200CheckBox.Name = "X2200CheckBox"
         Me.X2200CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2200CheckBox.TabIndex = 67
+        Me.X2200CheckBox.TabIndex = 60
         Me.X2200CheckBox.Text = "22:00"
         Me.X2200CheckBox.UseVisualStyleBackColor = True
         '
         '_22_00TextBox
         '
-        Me._22_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "22:00", True))
+        Me._22_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "22:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._22_00TextBox.Location = New System.Drawing.Point(445, 410)
         Me._22_00TextBox.Name = "_22_00TextBox"
         Me._22_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._22_00TextBox.TabIndex = 68
+        Me._22_00TextBox.TabIndex = 61
         '
         'X2230CheckBox
         '
-        Me.X2230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2230", True))
+        Me.X2230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2230", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2230CheckBox.Location = New System.Drawing.Point(385, 440)
         Me.X2230CheckBox.Name = "X2230CheckBox"
         Me.X2230CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2230CheckBox.TabIndex = 69
+        Me.X2230CheckBox.TabIndex = 62
         Me.X2230CheckBox.Text = "22:30"
         Me.X2230CheckBox.UseVisualStyleBackColor = True
         '
         '_22_30TextBox
         '
-        Me._22_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "22:30", True))
+        Me._22_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "22:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._22_30TextBox.Location = New System.Drawing.Point(445, 440)
         Me._22_30TextBox.Name = "_22_30TextBox"
         Me._22_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._22_30TextBox.TabIndex = 70
+        Me._22_30TextBox.TabIndex = 63
         '
         'X2300CheckBox
         '
-        Me.X2300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2300", True))
+        Me.X2300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2300", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2300CheckBox.Location = New System.Drawing.Point(385, 470)
         Me.X2300CheckBox.Name = "X2300CheckBox"
         Me.X2300CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2300CheckBox.TabIndex = 71
+        Me.X2300CheckBox.TabIndex = 64
         Me.X2300CheckBox.Text = "23:00"
         Me.X2300CheckBox.UseVisualStyleBackColor = True
         '
         '_23_00TextBox
         '
-        Me._23_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "23:00", True))
+        Me._23_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "23:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._23_00TextBox.Location = New System.Drawing.Point(445, 470)
         Me._23_00TextBox.Name = "_23_00TextBox"
         Me._23_00TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._23_00TextBox.TabIndex = 72
+        Me._23_00TextBox.TabIndex = 65
         '
         'X2330CheckBox
         '
-        Me.X2330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2330", True))
+        Me.X2330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x2330", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X2330CheckBox.Location = New System.Drawing.Point(385, 500)
         Me.X2330CheckBox.Name = "X2330CheckBox"
         Me.X2330CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X2330CheckBox.TabIndex = 73
+        Me.X2330CheckBox.TabIndex = 66
         Me.X2330CheckBox.Text = "23:30"
         Me.X2330CheckBox.UseVisualStyleBackColor = True
         '
         '_23_30TextBox
         '
-        Me._23_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "23:30", True))
+        Me._23_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "23:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._23_30TextBox.Location = New System.Drawing.Point(445, 500)
         Me._23_30TextBox.Name = "_23_30TextBox"
         Me._23_30TextBox.Size = New System.Drawing.Size(290, 20)
-        Me._23_30TextBox.TabIndex = 74
+        Me._23_30TextBox.TabIndex = 67
         '
         'Panel1
         '
@@ -950,243 +950,243 @@ Partial Class Agenda
         Me.GroupBox1.Location = New System.Drawing.Point(9, 364)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(227, 200)
-        Me.GroupBox1.TabIndex = 75
+        Me.GroupBox1.TabIndex = 4
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Madrugada"
         '
         'X0030CheckBox
         '
-        Me.X0030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0030", True))
+        Me.X0030CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0030", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0030CheckBox.Location = New System.Drawing.Point(3, 3)
         Me.X0030CheckBox.Name = "X0030CheckBox"
         Me.X0030CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0030CheckBox.TabIndex = 76
+        Me.X0030CheckBox.TabIndex = 0
         Me.X0030CheckBox.Text = "00:30"
         Me.X0030CheckBox.UseVisualStyleBackColor = True
         '
         '_00_30TextBox
         '
-        Me._00_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "00:30", True))
+        Me._00_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "00:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._00_30TextBox.Location = New System.Drawing.Point(63, 3)
         Me._00_30TextBox.Name = "_00_30TextBox"
         Me._00_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._00_30TextBox.TabIndex = 77
+        Me._00_30TextBox.TabIndex = 1
         '
         'X0100CheckBox
         '
-        Me.X0100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0100", True))
+        Me.X0100CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0100", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0100CheckBox.Location = New System.Drawing.Point(3, 29)
         Me.X0100CheckBox.Name = "X0100CheckBox"
         Me.X0100CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0100CheckBox.TabIndex = 78
+        Me.X0100CheckBox.TabIndex = 2
         Me.X0100CheckBox.Text = "01:00"
         Me.X0100CheckBox.UseVisualStyleBackColor = True
         '
         '_01_00TextBox
         '
-        Me._01_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "01:00", True))
+        Me._01_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "01:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._01_00TextBox.Location = New System.Drawing.Point(63, 29)
         Me._01_00TextBox.Name = "_01_00TextBox"
         Me._01_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._01_00TextBox.TabIndex = 79
+        Me._01_00TextBox.TabIndex = 3
         '
         'X0130CheckBox
         '
-        Me.X0130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0130", True))
+        Me.X0130CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0130", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0130CheckBox.Location = New System.Drawing.Point(3, 55)
         Me.X0130CheckBox.Name = "X0130CheckBox"
         Me.X0130CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0130CheckBox.TabIndex = 80
+        Me.X0130CheckBox.TabIndex = 4
         Me.X0130CheckBox.Text = "01:30"
         Me.X0130CheckBox.UseVisualStyleBackColor = True
         '
         '_01_30TextBox
         '
-        Me._01_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "01:30", True))
+        Me._01_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "01:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._01_30TextBox.Location = New System.Drawing.Point(63, 55)
         Me._01_30TextBox.Name = "_01_30TextBox"
         Me._01_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._01_30TextBox.TabIndex = 81
+        Me._01_30TextBox.TabIndex = 5
         '
         'X0200CheckBox
         '
-        Me.X0200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0200", True))
+        Me.X0200CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0200", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0200CheckBox.Location = New System.Drawing.Point(3, 81)
         Me.X0200CheckBox.Name = "X0200CheckBox"
         Me.X0200CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0200CheckBox.TabIndex = 82
+        Me.X0200CheckBox.TabIndex = 6
         Me.X0200CheckBox.Text = "02:00"
         Me.X0200CheckBox.UseVisualStyleBackColor = True
         '
         '_02_00TextBox
         '
-        Me._02_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "02:00", True))
+        Me._02_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "02:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._02_00TextBox.Location = New System.Drawing.Point(63, 81)
         Me._02_00TextBox.Name = "_02_00TextBox"
         Me._02_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._02_00TextBox.TabIndex = 83
+        Me._02_00TextBox.TabIndex = 7
         '
         'X0230CheckBox
         '
-        Me.X0230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0230", True))
+        Me.X0230CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0230", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0230CheckBox.Location = New System.Drawing.Point(3, 107)
         Me.X0230CheckBox.Name = "X0230CheckBox"
         Me.X0230CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0230CheckBox.TabIndex = 84
+        Me.X0230CheckBox.TabIndex = 8
         Me.X0230CheckBox.Text = "02:30"
         Me.X0230CheckBox.UseVisualStyleBackColor = True
         '
         '_02_30TextBox
         '
-        Me._02_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "02:30", True))
+        Me._02_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "02:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._02_30TextBox.Location = New System.Drawing.Point(63, 107)
         Me._02_30TextBox.Name = "_02_30TextBox"
         Me._02_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._02_30TextBox.TabIndex = 85
+        Me._02_30TextBox.TabIndex = 9
         '
         'X0300CheckBox
         '
-        Me.X0300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0300", True))
+        Me.X0300CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0300", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0300CheckBox.Location = New System.Drawing.Point(3, 133)
         Me.X0300CheckBox.Name = "X0300CheckBox"
         Me.X0300CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0300CheckBox.TabIndex = 86
+        Me.X0300CheckBox.TabIndex = 10
         Me.X0300CheckBox.Text = "03:00"
         Me.X0300CheckBox.UseVisualStyleBackColor = True
         '
         '_03_00TextBox
         '
-        Me._03_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "03:00", True))
+        Me._03_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "03:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._03_00TextBox.Location = New System.Drawing.Point(63, 133)
         Me._03_00TextBox.Name = "_03_00TextBox"
         Me._03_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._03_00TextBox.TabIndex = 87
+        Me._03_00TextBox.TabIndex = 11
         '
         'X0330CheckBox
         '
-        Me.X0330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0330", True))
+        Me.X0330CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0330", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0330CheckBox.Location = New System.Drawing.Point(3, 159)
         Me.X0330CheckBox.Name = "X0330CheckBox"
         Me.X0330CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0330CheckBox.TabIndex = 88
+        Me.X0330CheckBox.TabIndex = 12
         Me.X0330CheckBox.Text = "03:30"
         Me.X0330CheckBox.UseVisualStyleBackColor = True
         '
         '_03_30TextBox
         '
-        Me._03_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "03:30", True))
+        Me._03_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "03:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._03_30TextBox.Location = New System.Drawing.Point(63, 159)
         Me._03_30TextBox.Name = "_03_30TextBox"
         Me._03_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._03_30TextBox.TabIndex = 89
+        Me._03_30TextBox.TabIndex = 13
         '
         'X0400CheckBox
         '
-        Me.X0400CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0400", True))
+        Me.X0400CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0400", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0400CheckBox.Location = New System.Drawing.Point(3, 185)
         Me.X0400CheckBox.Name = "X0400CheckBox"
         Me.X0400CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0400CheckBox.TabIndex = 90
+        Me.X0400CheckBox.TabIndex = 14
         Me.X0400CheckBox.Text = "04:00"
         Me.X0400CheckBox.UseVisualStyleBackColor = True
         '
         '_04_00TextBox
         '
-        Me._04_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "04:00", True))
+        Me._04_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "04:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._04_00TextBox.Location = New System.Drawing.Point(63, 185)
         Me._04_00TextBox.Name = "_04_00TextBox"
         Me._04_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._04_00TextBox.TabIndex = 91
+        Me._04_00TextBox.TabIndex = 15
         '
         'X0430CheckBox
         '
-        Me.X0430CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0430", True))
+        Me.X0430CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0430", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0430CheckBox.Location = New System.Drawing.Point(3, 211)
         Me.X0430CheckBox.Name = "X0430CheckBox"
         Me.X0430CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0430CheckBox.TabIndex = 92
+        Me.X0430CheckBox.TabIndex = 16
         Me.X0430CheckBox.Text = "04:30"
         Me.X0430CheckBox.UseVisualStyleBackColor = True
         '
         '_04_30TextBox
         '
-        Me._04_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "04:30", True))
+        Me._04_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "04:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._04_30TextBox.Location = New System.Drawing.Point(63, 211)
         Me._04_30TextBox.Name = "_04_30TextBox"
         Me._04_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._04_30TextBox.TabIndex = 93
+        Me._04_30TextBox.TabIndex = 17
         '
         'X0500CheckBox
         '
-        Me.X0500CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0500", True))
+        Me.X0500CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0500", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0500CheckBox.Location = New System.Drawing.Point(3, 237)
         Me.X0500CheckBox.Name = "X0500CheckBox"
         Me.X0500CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0500CheckBox.TabIndex = 94
+        Me.X0500CheckBox.TabIndex = 18
         Me.X0500CheckBox.Text = "05:00"
         Me.X0500CheckBox.UseVisualStyleBackColor = True
         '
         '_05_00TextBox
         '
-        Me._05_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "05:00", True))
+        Me._05_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "05:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._05_00TextBox.Location = New System.Drawing.Point(63, 237)
         Me._05_00TextBox.Name = "_05_00TextBox"
         Me._05_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._05_00TextBox.TabIndex = 95
+        Me._05_00TextBox.TabIndex = 19
         '
         'X0530CheckBox
         '
-        Me.X0530CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0530", True))
+        Me.X0530CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0530", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0530CheckBox.Location = New System.Drawing.Point(3, 263)
         Me.X0530CheckBox.Name = "X0530CheckBox"
         Me.X0530CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0530CheckBox.TabIndex = 96
+        Me.X0530CheckBox.TabIndex = 20
         Me.X0530CheckBox.Text = "05:30"
         Me.X0530CheckBox.UseVisualStyleBackColor = True
         '
         '_05_30TextBox
         '
-        Me._05_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "05:30", True))
+        Me._05_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "05:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._05_30TextBox.Location = New System.Drawing.Point(63, 263)
         Me._05_30TextBox.Name = "_05_30TextBox"
         Me._05_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._05_30TextBox.TabIndex = 97
+        Me._05_30TextBox.TabIndex = 21
         '
         'X0600CheckBox
         '
-        Me.X0600CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0600", True))
+        Me.X0600CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0600", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0600CheckBox.Location = New System.Drawing.Point(3, 289)
         Me.X0600CheckBox.Name = "X0600CheckBox"
         Me.X0600CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0600CheckBox.TabIndex = 98
+        Me.X0600CheckBox.TabIndex = 22
         Me.X0600CheckBox.Text = "06:00"
         Me.X0600CheckBox.UseVisualStyleBackColor = True
         '
         '_06_00TextBox
         '
-        Me._06_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "06:00", True))
+        Me._06_00TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "06:00", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._06_00TextBox.Location = New System.Drawing.Point(63, 289)
         Me._06_00TextBox.Name = "_06_00TextBox"
         Me._06_00TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._06_00TextBox.TabIndex = 99
+        Me._06_00TextBox.TabIndex = 23
         '
         'X0630CheckBox
         '
-        Me.X0630CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0630", True))
+        Me.X0630CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.SalaBindingSource, "x0630", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.X0630CheckBox.Location = New System.Drawing.Point(3, 315)
         Me.X0630CheckBox.Name = "X0630CheckBox"
         Me.X0630CheckBox.Size = New System.Drawing.Size(58, 20)
-        Me.X0630CheckBox.TabIndex = 100
+        Me.X0630CheckBox.TabIndex = 24
         Me.X0630CheckBox.Text = "06:30"
         Me.X0630CheckBox.UseVisualStyleBackColor = True
         '
         '_06_30TextBox
         '
-        Me._06_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "06:30", True))
+        Me._06_30TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "06:30", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me._06_30TextBox.Location = New System.Drawing.Point(63, 315)
         Me._06_30TextBox.Name = "_06_30TextBox"
         Me._06_30TextBox.Size = New System.Drawing.Size(135, 20)
-        Me._06_30TextBox.TabIndex = 101
+        Me._06_30TextBox.TabIndex = 25
         '
         'Label1
         '
@@ -1194,16 +1194,16 @@ Partial Class Agenda
         Me.Label1.Location = New System.Drawing.Point(9, 205)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(227, 26)
-        Me.Label1.TabIndex = 102
+        Me.Label1.TabIndex = 10
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'DiaLabel3
         '
-        Me.DiaLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "Dia", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "d"))
+        Me.DiaLabel3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SalaBindingSource, "Dia", True))
         Me.DiaLabel3.Location = New System.Drawing.Point(70, 284)
         Me.DiaLabel3.Name = "DiaLabel3"
         Me.DiaLabel3.Size = New System.Drawing.Size(166, 20)
-        Me.DiaLabel3.TabIndex = 103
+        Me.DiaLabel3.TabIndex = 11
         '
         'CheckBox1
         '
@@ -1211,7 +1211,7 @@ Partial Class Agenda
         Me.CheckBox1.Location = New System.Drawing.Point(9, 307)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(156, 17)
-        Me.CheckBox1.TabIndex = 104
+        Me.CheckBox1.TabIndex = 2
         Me.CheckBox1.Text = "Madrugada (00:30 - 06:30)"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
@@ -1220,15 +1220,15 @@ Partial Class Agenda
         Me.MonthCalendar1.Location = New System.Drawing.Point(9, 34)
         Me.MonthCalendar1.MaxSelectionCount = 1
         Me.MonthCalendar1.Name = "MonthCalendar1"
-        Me.MonthCalendar1.TabIndex = 105
+        Me.MonthCalendar1.TabIndex = 1
         '
         'DiaLabel1
         '
-        Me.DiaLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataBindingSource, "Dia", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "d"))
+        Me.DiaLabel1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataBindingSource, "Dia", True))
         Me.DiaLabel1.Location = New System.Drawing.Point(70, 238)
         Me.DiaLabel1.Name = "DiaLabel1"
         Me.DiaLabel1.Size = New System.Drawing.Size(166, 20)
-        Me.DiaLabel1.TabIndex = 106
+        Me.DiaLabel1.TabIndex = 12
         '
         'Solvania_CADDataSet
         '
@@ -1370,8 +1370,8 @@ Partial Class Agenda
         '
         'SalaBindingSource
         '
-        Me.SalaBindingSource.DataMember = "DataSala"
         Me.SalaBindingSource.DataSource = Me.DataBindingSource
+        Me.SalaBindingSource.DataMember = "DataSala"
         '
         'Agenda
         '

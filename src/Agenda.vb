@@ -1,6 +1,13 @@
 Partial Public Class Agenda
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        ' The code reads an empty DiaLabel1 or DiaLabel3 as a day with no row; under Mono a bound
+        ' control keeps the last row's value when its list becomes empty, so the stand-in clears it.
+        MonoEmptyLists.Follow(Me)
+    End Sub
+
     ''' <summary>
     ''' Validate commits the focused control's edit. EndEdit pushes each binding source's current
     ''' row into the DataSet before UpdateAll writes every changed table. Sala is then refilled to
