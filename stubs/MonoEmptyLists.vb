@@ -14,7 +14,7 @@ Friend Module MonoEmptyLists
             AddHandler list.ListChanged, Sub(sender, e)
                                              If list.Count > 0 Then Return
                                              ' A child BindingSource reads its list again (EndInit), now from no parent row.
-                                             For Each child In sources.Where(Function(s) s.DataSource Is list AndAlso s.Count > 0)
+                                             For Each child In sources.Where(Function(s) s.DataSource Is list)
                                                  CType(child, ISupportInitialize).BeginInit()
                                                  CType(child, ISupportInitialize).EndInit()
                                              Next
