@@ -27,7 +27,7 @@ Partial Public Class Paciente
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
 
     'Pacientes Atendimento
-    Private Sub Paciente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Paciente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Carrega dados para o form Paciente
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
         Me.PacientesTableAdapter.Fill(Me.Solvania_CADDataSet.Pacientes)
@@ -58,7 +58,7 @@ Partial Public Class Paciente
     End Sub
 
     'botão fechar janela e salvar dados
-    Private Sub Paciente_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Paciente_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         'Desabilitar preview visualização da camera
         fechaJanelaVisualizacao()
