@@ -1,6 +1,16 @@
 Partial Public Class NovoCadastro
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The form opens on a new, empty patient record. AdicionouPaciente = 1 lets the first entry
+    ''' into the birth-date, age or profession box, or into the Perfil tab, save it once.
+    ''' </summary>
+    Private Sub NovoCadastro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
+        Me.PacientesTableAdapter.Fill(Me.Solvania_CADDataSet.Pacientes)
+        Me.PacientesBindingSource.AddNew()
+        AdicionouPaciente = 1
+    End Sub
 
     ''' <summary>
     ''' When a new patient has just been added, entering this field saves the patient once. EndEdit
