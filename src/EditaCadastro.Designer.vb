@@ -1765,8 +1765,8 @@ Partial Class EditaCadastro
         Me.TextBox6.Size = New System.Drawing.Size(380, 25)
         Me.TextBox6.TabIndex = 8
         'AtendimentosBindingSource
-        Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         Me.AtendimentosBindingSource.DataSource = Me.PacientesBindingSource
+        Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         'TextBox5
         Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AtendimentosBindingSource, "Pulso", True))
         Me.TextBox5.Location = New System.Drawing.Point(70, 283)
@@ -1933,6 +1933,7 @@ Partial Class EditaCadastro
         'AtendimentosTableAdapter
         Me.AtendimentosTableAdapter.ClearBeforeFill = True
         'PacientesDataGridView
+        Me.PacientesDataGridView.AllowUserToAddRows = False
         Me.PacientesDataGridView.AutoGenerateColumns = False
         Me.PacientesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.PacientesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewImageColumn1, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewTextBoxColumn29, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewTextBoxColumn30, Me.DataGridViewCheckBoxColumn5, Me.DataGridViewTextBoxColumn31, Me.DataGridViewCheckBoxColumn6, Me.DataGridViewTextBoxColumn32, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewImageColumn2, Me.DataGridViewTextBoxColumn49, Me.DataGridViewImageColumn3, Me.DataGridViewTextBoxColumn50, Me.DataGridViewImageColumn4, Me.DataGridViewTextBoxColumn51, Me.DataGridViewImageColumn5, Me.DataGridViewTextBoxColumn52, Me.DataGridViewTextBoxColumn53, Me.DataGridViewImageColumn6, Me.DataGridViewTextBoxColumn54, Me.DataGridViewImageColumn7, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60})

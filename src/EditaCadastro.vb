@@ -140,7 +140,9 @@ Partial Public Class EditaCadastro
 
             ' Image.FromFile keeps the chosen file open for as long as this image is alive, so the
             ' file stays locked while it is shown.
+            ' Mono's EndEdit does not read the bound controls, so the picture is handed to the row here.
             Me.Imagem_de_EXAMESPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Me.Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -150,6 +152,7 @@ Partial Public Class EditaCadastro
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.Imagem_de_EXAMES_02PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Me.Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -159,6 +162,7 @@ Partial Public Class EditaCadastro
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Me.Imagem_de_EXAMES_03PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Me.Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -169,18 +173,21 @@ Partial Public Class EditaCadastro
             ' Only the picture shown is cleared. The change reaches the database only through a
             ' later save.
             Me.Imagem_de_EXAMESPictureBox.Image = Nothing
+            Me.Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         If MsgBox("Exclui o Exame?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             Me.Imagem_de_EXAMES_02PictureBox.Image = Nothing
+            Me.Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         If MsgBox("Exclui o Exame?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             Me.Imagem_de_EXAMES_03PictureBox.Image = Nothing
+            Me.Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 

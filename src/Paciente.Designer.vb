@@ -1770,8 +1770,8 @@ Partial Class Paciente
         Me.TextBox6.Size = New System.Drawing.Size(380, 25)
         Me.TextBox6.TabIndex = 8
         'AtendimentosBindingSource
-        Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         Me.AtendimentosBindingSource.DataSource = Me.PacientesBindingSource
+        Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         'TextBox5
         Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AtendimentosBindingSource, "Pulso", True))
         Me.TextBox5.Location = New System.Drawing.Point(70, 283)

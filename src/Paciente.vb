@@ -91,8 +91,9 @@ Partial Public Class Paciente
         AtendimentosTableAdapter.Fill(Solvania_CADDataSet.Atendimentos)
         PacientesTableAdapter.Fill(Solvania_CADDataSet.Pacientes)
         ' Highest patient code first. The two Fills reload both tables from the database and drop
-        ' any unsaved changes in them.
-        PacientesBindingSource.Sort = "Código do Paciente DESC"
+        ' any unsaved changes in them. Mono's BindingSource.Sort reads only the first word of a column
+        ' name, so the sort is given to the list's DataView.
+        CType(PacientesBindingSource.List, DataView).Sort = "[Código do Paciente] DESC"
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs)
@@ -120,6 +121,9 @@ Partial Public Class Paciente
 
     'buscas por nome e consultas
     Private Sub carregaDadosNOME(ByVal Nome As String)
+        ' Mono keeps a position past the end of a list that a filter shortens, and its grid then
+        ' keeps the old rows; from the first row the list is redrawn.
+        PacientesBindingSource.Position = 0
         PacientesBindingSource.DataSource = Solvania_CADDataSet.Pacientes
         ' Apostrophes are doubled to escape them inside the filter literal: D'Ávila becomes
         ' 'D''Ávila'. The % on both sides makes the search match any part of the name.
@@ -130,6 +134,7 @@ Partial Public Class Paciente
 
     'buscas por doenças
     Private Sub carregaDadosQUEIXA(ByVal Queixa As String)
+        PacientesBindingSource.Position = 0
         PacientesBindingSource.DataSource = Solvania_CADDataSet.Pacientes
         ' Same escaping and substring match as the name search, applied to QUEIXA1.
         PacientesBindingSource.Filter = "QUEIXA1 LIKE'%" & Replace(Queixa, "'", "''") & "%'"
@@ -361,6 +366,8 @@ Partial Public Class Paciente
 
         'Carrega imagem (Foto) do AREA DE TRANSFERÊNCIA no PictureBox
         FotoPictureBox.Image = Clipboard.GetImage
+        ' Mono's EndEdit does not read the bound controls, so the picture is handed to the row here.
+        FotoPictureBox.DataBindings("Image").WriteValue()
 
         'Salva dados das tabelas quando
         PacientesBindingSource.EndEdit()
@@ -374,10 +381,11 @@ Partial Public Class Paciente
     Private Sub btnApagar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApagar.Click
 
         If MsgBox("Deseja apagar foto do paciente?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
-            ' Same clipboard trick: Clear then GetImage leaves the photo empty. The row changes
+            ' Same clipboard trick: Clear then GetImage leaves the photo empty. The database changes
             ' only when it is later saved.
             Clipboard.Clear()
             FotoPictureBox.Image = Clipboard.GetImage
+            FotoPictureBox.DataBindings("Image").WriteValue()
 
             btnParar.Enabled = False
             btnCaptura.Enabled = False
