@@ -56,6 +56,10 @@ Public Class UsuarioSenha
                 TextBox2.Text = ""
                 S1Label1.Text = "1"
 
+                ' Under Mono, EndEdit does not first write the bound labels' text into the row, as .NET does.
+                For Each campo As Binding In UsuarioBindingSource.CurrencyManager.Bindings
+                    campo.WriteValue()
+                Next
                 UsuarioBindingSource.EndEdit()
                 TableAdapterManager.UpdateAll(Me._ATLAS_MTC_SDataSet)
 
