@@ -2,7 +2,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 
 Public Class SenhaTests
-    ' The Usuario row as it stands in the database now.
+    ''' <summary>The Usuario row as the database holds it now.</summary>
     Private Shared Function Usuario() As DataRow
         Dim data As New ATLAS._ATLAS_MTC_SDataSet
         Dim adapter As New ATLAS._ATLAS_MTC_SDataSetTableAdapters.UsuarioTableAdapter
@@ -14,14 +14,21 @@ Public Class SenhaTests
         Return Application.OpenForms.Cast(Of Form)().Contains(form)
     End Function
 
+    Private Shared Function Hash(text As String) As String
+        Return Convert.ToBase64String(New MD5CryptoServiceProvider().ComputeHash(Encoding.UTF8.GetBytes(text)))
+    End Function
+
     <Fact>
     Public Sub EmptyFirstPasswordOpensUsuarioSenha()
         Ui.Run(Sub()
                    Dim nova = ATLAS.My.MyProject.Forms.NovaSenhaMTC
                    nova.Show()
-                   nova.Button1.PerformClick()
-                   Assert.True(IsOpen(ATLAS.My.MyProject.Forms.UsuarioSenha))
+                   Using d As New Dialogs()
+                       nova.Button1.PerformClick()
+                       Assert.Empty(d.Texts)
+                   End Using
                    Assert.False(IsOpen(nova))
+                   Assert.True(IsOpen(ATLAS.My.MyProject.Forms.UsuarioSenha))
                End Sub)
     End Sub
 
@@ -35,50 +42,23 @@ Public Class SenhaTests
                    Using d As New Dialogs(DialogResult.Yes)
                        senha.BtRegSenha.PerformClick()
                    End Using
+                   Assert.False(IsOpen(senha))
                    Assert.True(IsOpen(ATLAS.My.MyProject.Forms.IntrodutorMTC))
                    Dim row = Usuario()
-                   Dim md5 As New MD5CryptoServiceProvider
-                   Dim s5 = Convert.ToBase64String(md5.ComputeHash(Encoding.UTF8.GetBytes("x")))
-                   Assert.Equal("1", row("S1"))
-                   Assert.Equal(CStr(Now.Date), row("DTI"))
-                   Assert.Equal(s5, row("S5"))
-                   Assert.Equal(Convert.ToBase64String(md5.ComputeHash(Encoding.UTF8.GetBytes(s5 & row("DTI")))), row("S3"))
+                   Assert.Equal({"1", CStr(Now.Date), Hash("x"), Hash(Hash("x") & CStr(Now.Date))}, {row("S1"), row("DTI"), row("S5"), row("S3")})
 
                    Dim nova = ATLAS.My.MyProject.Forms.NovaSenhaMTC
                    nova.Show()
-                   nova.TextBox1.Text = "y"
                    Using d As New Dialogs()
+                       nova.TextBox1.Text = "y"
+                       nova.Button1.PerformClick()
+                       Assert.True(IsOpen(nova))
+                       nova.TextBox1.Text = "x"
                        nova.Button1.PerformClick()
                        Assert.Equal({"Senha não confere"}, d.Texts)
                    End Using
-                   Assert.True(IsOpen(nova))
-                   nova.TextBox1.Text = "x"
-                   nova.Button1.PerformClick()
                    Assert.False(IsOpen(nova))
                    Assert.True(IsOpen(ATLAS.My.MyProject.Forms.UsuarioSenha))
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub UsuarioSenhaRefusesBadPasswordsAndCancelBeforeTheFirst()
-        Ui.Run(Sub()
-                   Dim senha = ATLAS.My.MyProject.Forms.UsuarioSenha
-                   senha.Show()
-                   Using d As New Dialogs()
-                       For Each pair In {({"", ""}), ({" x", " x"}), ({"x ", "x "}), ({"x", "y"})}
-                           senha.TextBox1.Text = pair(0)
-                           senha.TextBox2.Text = pair(1)
-                           senha.BtRegSenha.PerformClick()
-                       Next
-                       senha.BtCancelReg.PerformClick()
-                       Assert.Equal({"A informação da senha é obrigatória",
-                                     "A senha não pode iniciar nem terminar com espaços.",
-                                     "A senha não pode iniciar nem terminar com espaços.",
-                                     "A senha não confere",
-                                     "É obrigatório alterar a senha"}, d.Texts)
-                   End Using
-                   Assert.True(IsOpen(senha))
-                   Assert.Equal(".", Usuario()("S1"))
                End Sub)
     End Sub
 
@@ -87,14 +67,14 @@ Public Class SenhaTests
         Ui.Run(Sub()
                    Dim senha = ATLAS.My.MyProject.Forms.SenhaEditor
                    senha.Show()
-                   senha.TextBox1.Text = "errada"
                    Using d As New Dialogs()
+                       senha.TextBox1.Text = "errada"
+                       senha.BtSenhaOK.PerformClick()
+                       Assert.True(IsOpen(senha))
+                       senha.TextBox1.Text = ""
                        senha.BtSenhaOK.PerformClick()
                        Assert.Equal({"Senha não confere"}, d.Texts)
                    End Using
-                   Assert.True(IsOpen(senha))
-                   senha.TextBox1.Text = ""
-                   senha.BtSenhaOK.PerformClick()
                    Assert.False(IsOpen(senha))
                    Assert.True(IsOpen(ATLAS.My.MyProject.Forms.Editar))
                End Sub)
@@ -112,6 +92,7 @@ Public Class SenhaTests
                    editar.TextBox1.Text = "P"
                    Assert.Equal({"P1", "P7"}, editar.PontosDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
 
+                   ' As a user does: pick P7, type into the PET function box, then press Salvar (the box loses focus).
                    editar.PontosDataGridView.CurrentCell = editar.PontosDataGridView.Rows(1).Cells(0)
                    editar.ActiveControl = editar.FunçãoTextBox
                    editar.FunçãoTextBox.Text = "nova"
@@ -137,9 +118,32 @@ Public Class SenhaTests
                        emergencia.Button1.PerformClick()
                        Assert.Equal({"Código de Manutenção não conferere. Verifique se não tem espaços em branco."}, d.Texts)
                    End Using
+                   Assert.True(IsOpen(emergencia))
                    Dim row = Usuario()
-                   Assert.Equal("", row("DV"))
-                   Assert.Equal("", row("DVH"))
+                   Assert.Equal({"", ""}, {row("DV"), row("DVH")})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UsuarioSenhaRefusesBadPasswordsAndCancelBeforeTheFirst()
+        Ui.Run(Sub()
+                   Dim senha = ATLAS.My.MyProject.Forms.UsuarioSenha
+                   senha.Show()
+                   Using d As New Dialogs()
+                       For Each pair In {({"", ""}), ({" x", " x"}), ({"x ", "x "}), ({"x", "y"})}
+                           senha.TextBox1.Text = pair(0)
+                           senha.TextBox2.Text = pair(1)
+                           senha.BtRegSenha.PerformClick()
+                       Next
+                       senha.BtCancelReg.PerformClick()
+                       Assert.Equal({"A informação da senha é obrigatória",
+                                     "A senha não pode iniciar nem terminar com espaços.",
+                                     "A senha não pode iniciar nem terminar com espaços.",
+                                     "A senha não confere",
+                                     "É obrigatório alterar a senha"}, d.Texts)
+                   End Using
+                   Assert.True(IsOpen(senha))
+                   Assert.Equal(".", Usuario()("S1"))
                End Sub)
     End Sub
 End Class
