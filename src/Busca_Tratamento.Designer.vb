@@ -105,7 +105,7 @@ Partial Class Busca_Tratamento
         Me.DoençaDataGridViewTextBoxColumn.HeaderText = "Doença"
         Me.DoençaDataGridViewTextBoxColumn.Name = "DoençaDataGridViewTextBoxColumn"
         Me.DoençaDataGridViewTextBoxColumn.ReadOnly = True
-        Me.DoençaDataGridViewTextBoxColumn.Width = 210
+        Me.DoençaDataGridViewTextBoxColumn.Width = 190
         '
         'BuscaBindingSource
         '
@@ -149,7 +149,7 @@ Partial Class Busca_Tratamento
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(608, 415)
         Me.Controls.Add(Me.ProtocoloTextBox)
         Me.Controls.Add(ProtocoloLabel)

@@ -6,9 +6,21 @@ Partial Public Class NovoCadastro
     ''' into the birth-date, age or profession box, or into the Perfil tab, save it once.
     ''' </summary>
     Private Sub NovoCadastro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono a bound PictureBox or CheckBox throws on a missing value (DBNull) instead of
+        ' showing none, so the exam pictures get a blank image and the check boxes stay unchecked.
+        For Each exame As PictureBox In New PictureBox() {Me.Imagem_de_EXAMESPictureBox, Me.Imagem_de_EXAMES_02PictureBox, Me.Imagem_de_EXAMES_03PictureBox}
+            exame.DataBindings("Image").NullValue = New Bitmap(1, 1)
+        Next
+        For Each marca As CheckBox In New CheckBox() {Me.TENSÃOCheckBox, Me.ESTRESSECheckBox, Me.ANSIEDADECheckBox, Me.DEPRESSÃOCheckBox, Me.TABAGISMOCheckBox, Me.ETILISMOCheckBox, Me.DROGASCheckBox}
+            marca.DataBindings("CheckState").NullValue = CheckState.Unchecked
+        Next
+        ' Under Mono, too, a BindingSource drops a relation DataMember set while its parent is still
+        ' initializing (InitializeComponent), so it is set again here, as the designer set it.
+        Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
         Me.PacientesTableAdapter.Fill(Me.Solvania_CADDataSet.Pacientes)
-        Me.PacientesBindingSource.AddNew()
+        ' Mono's AddNew does not move to the new row.
+        Me.PacientesBindingSource.Position = Me.PacientesBindingSource.IndexOf(Me.PacientesBindingSource.AddNew())
         AdicionouPaciente = 1
     End Sub
 
@@ -79,6 +91,9 @@ Partial Public Class NovoCadastro
         If LiberaAddAtendimento = 1 Then
             Me.AtendimentosBindingSource.AddNew()
             Data_atendimentoLabel2.Text = Now()
+            ' Under Mono neither EndEdit nor this label (whose binding starts only once the tab's
+            ' controls are shown, after this) carries the date into the visit, so it is set there.
+            Me.AtendimentosBindingSource.Current("Data atendimento") = Now()
             LiberaAddAtendimento = 0
         End If
     End Sub
@@ -139,6 +154,9 @@ Partial Public Class NovoCadastro
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             Imagem_de_EXAMESPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            ' Under Mono EndEdit does not take the picture box's image into the patient row;
+            ' WriteValue does.
+            Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -146,6 +164,7 @@ Partial Public Class NovoCadastro
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             Imagem_de_EXAMES_02PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -153,6 +172,7 @@ Partial Public Class NovoCadastro
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             Imagem_de_EXAMES_03PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
@@ -160,18 +180,21 @@ Partial Public Class NovoCadastro
         ' The image is cleared only after the user answers Yes.
         If MsgBox("Exclui o Exame?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             Imagem_de_EXAMESPictureBox.Image = Nothing
+            Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         If MsgBox("Exclui o Exame?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             Imagem_de_EXAMES_02PictureBox.Image = Nothing
+            Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         If MsgBox("Exclui o Exame?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             Imagem_de_EXAMES_03PictureBox.Image = Nothing
+            Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
 End Class

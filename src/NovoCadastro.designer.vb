@@ -135,7 +135,6 @@ Partial Class NovoCadastro
         Dim EVALabel As System.Windows.Forms.Label
         Dim OBSLabel As System.Windows.Forms.Label
         Dim EvoluçãoLabel As System.Windows.Forms.Label
-        Dim Label17 As System.Windows.Forms.Label
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NovoCadastro))
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
@@ -312,7 +311,6 @@ Partial Class NovoCadastro
         EVALabel = New System.Windows.Forms.Label()
         OBSLabel = New System.Windows.Forms.Label()
         EvoluçãoLabel = New System.Windows.Forms.Label()
-        Label17 = New System.Windows.Forms.Label()
         Label6 = New System.Windows.Forms.Label()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
@@ -834,15 +832,6 @@ Partial Class NovoCadastro
         EvoluçãoLabel.Size = New System.Drawing.Size(65, 15)
         EvoluçãoLabel.TabIndex = 19
         EvoluçãoLabel.Text = "Evolução"
-        'Label17
-        Label17.AutoSize = True
-        Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Label17.ForeColor = System.Drawing.Color.Navy
-        Label17.Location = New System.Drawing.Point(608, 77)
-        Label17.Name = "Label17"
-        Label17.Size = New System.Drawing.Size(43, 15)
-        Label17.TabIndex = 80
-        Label17.Text = "FOTO"
         'TabControl1
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage7)
@@ -861,7 +850,6 @@ Partial Class NovoCadastro
         Me.TabPage1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.TabPage1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.TabPage1.Controls.Add(Label6)
-        Me.TabPage1.Controls.Add(Label17)
         Me.TabPage1.Controls.Add(Me.NascimentoTextBox)
         Me.TabPage1.Controls.Add(Me.OBS_CadastroTextBox)
         Me.TabPage1.Controls.Add(Me.BairroTextBox)
@@ -910,7 +898,6 @@ Partial Class NovoCadastro
         'PacientesBindingSource
         Me.PacientesBindingSource.DataMember = "Pacientes"
         Me.PacientesBindingSource.DataSource = Me.Solvania_CADDataSet
-        Me.PacientesBindingSource.Sort = "Código do Paciente DESC"
         'Solvania_CADDataSet
         Me.Solvania_CADDataSet.DataSetName = "solvania_CADDataSet"
         Me.Solvania_CADDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
