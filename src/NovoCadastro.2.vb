@@ -6,15 +6,7 @@ Partial Public Class NovoCadastro
     ''' into the birth-date, age or profession box, or into the Perfil tab, save it once.
     ''' </summary>
     Private Sub NovoCadastro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Under Mono a bound PictureBox or CheckBox throws on a missing value (DBNull) instead of
-        ' showing none, so the exam pictures get a blank image and the check boxes stay unchecked.
-        For Each exame As PictureBox In New PictureBox() {Me.Imagem_de_EXAMESPictureBox, Me.Imagem_de_EXAMES_02PictureBox, Me.Imagem_de_EXAMES_03PictureBox}
-            exame.DataBindings("Image").NullValue = New Bitmap(1, 1)
-        Next
-        For Each marca As CheckBox In New CheckBox() {Me.TENSÃOCheckBox, Me.ESTRESSECheckBox, Me.ANSIEDADECheckBox, Me.DEPRESSÃOCheckBox, Me.TABAGISMOCheckBox, Me.ETILISMOCheckBox, Me.DROGASCheckBox}
-            marca.DataBindings("CheckState").NullValue = CheckState.Unchecked
-        Next
-        ' Under Mono, too, a BindingSource drops a relation DataMember set while its parent is still
+        ' Under Mono a BindingSource drops a relation DataMember set while its parent is still
         ' initializing (InitializeComponent), so it is set again here, as the designer set it.
         Me.AtendimentosBindingSource.DataMember = "PacientesAtendimentos"
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
