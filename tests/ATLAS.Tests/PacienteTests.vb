@@ -1,0 +1,157 @@
+Imports System.IO
+Imports System.Reflection
+Imports ATLAS.solvania_CADDataSetTableAdapters
+
+Public Class PacienteTests
+
+    ' A patient stored through the program's adapter; returns its code.
+    Private Shared Function AddPatient(ByVal nome As String, ByVal queixa As String, Optional ByVal exame As Byte() = Nothing) As Integer
+        Dim t As New solvania_CADDataSet.PacientesDataTable
+        Dim r = t.NewPacientesRow()
+        r.NOME = nome
+        r.QUEIXA1 = queixa
+        r.DATA = Today
+        If exame IsNot Nothing Then r.Imagem_de_EXAMES = exame
+        t.AddPacientesRow(r)
+        Dim a As New PacientesTableAdapter
+        a.Update(t)
+        Return a.GetData().First(Function(x) x.NOME = nome).Código_do_Paciente
+    End Function
+
+    Private Shared Sub AddVisit(ByVal paciente As Integer)
+        Dim t As New solvania_CADDataSet.AtendimentosDataTable
+        Dim r = t.NewAtendimentosRow()
+        r.Data_atendimento = Today
+        r("Cód Relaciona com Paciente") = paciente
+        t.AddAtendimentosRow(r)
+        Call New AtendimentosTableAdapter().Update(t.Select())
+    End Sub
+
+    Private Shared Function Stored(ByVal nome As String) As solvania_CADDataSet.PacientesRow
+        Return New PacientesTableAdapter().GetData().FirstOrDefault(Function(x) x.NOME = nome)
+    End Function
+
+    Private Shared Function Listed(ByVal f As Paciente) As String()
+        Return f.PacientesDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
+    End Function
+
+    ' Opens Paciente as the program does, on the given patient.
+    Private Shared Function Open(ByVal nome As String) As Paciente
+        Dim f = ATLAS.My.MyProject.Forms.Paciente
+        f.Show()
+        f.PacientesBindingSource.Position = f.PacientesBindingSource.Find("NOME", nome)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SearchByNameAndByComplaintNarrowsTheList()
+        Ui.Run(Sub()
+                   AddPatient("Ana Souza", "dor de cabeça")
+                   AddPatient("Bruno Lima", "dor d'alma")
+                   AddPatient("Carla Dias", "insônia")
+                   Dim f = Open("Ana Souza")
+                   Assert.Equal(3, Listed(f).Length)
+                   f.RadioButton1.Checked = True
+                   f.TextBoxBUSCA.Text = "lim"
+                   Assert.Equal({"Bruno Lima"}, Listed(f))
+                   f.RadioButton2.Checked = True
+                   f.TextBoxBUSCA.Text = "d'al"
+                   Assert.Equal({"Bruno Lima"}, Listed(f))
+                   f.TextBoxBUSCA.Text = "dor"
+                   Assert.Equal(2, Listed(f).Length)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshListsTheNewestPatientFirst()
+        Ui.Run(Sub()
+                   AddPatient("Ana Souza", "")
+                   Dim f = Open("Ana Souza")
+                   AddPatient("Bruno Lima", "")
+                   f.Button23.PerformClick()
+                   Assert.Equal({"Bruno Lima", "Ana Souza"}, Listed(f))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedPatientIsWrittenWhenTheFormCloses()
+        Ui.Run(Sub()
+                   AddPatient("Ana Souza", "")
+                   AddPatient("Bruno Lima", "")
+                   Dim f = Open("Bruno Lima")
+                   Using New Dialogs(DialogResult.Yes)
+                       f.DelPACIENTE.PerformClick()
+                   End Using
+                   Assert.NotNull(Stored("Bruno Lima"))
+                   f.Close()
+                   Assert.Null(Stored("Bruno Lima"))
+                   Assert.NotNull(Stored("Ana Souza"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAVisitWhereThereIsNoneSaysSo()
+        Ui.Run(Sub()
+                   AddVisit(AddPatient("Ana Souza", ""))
+                   AddPatient("Bruno Lima", "")
+                   Dim f = Open("Bruno Lima")
+                   f.TabControl1.SelectedTab = f.TabPage2
+                   Using d As New Dialogs(DialogResult.Yes)
+                       f.DelATENDIMENTO.PerformClick()
+                       Assert.Equal({"Exclui este atendimento?", "Não há registro para ser eliminado"}, d.Texts)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CapturedPhotoIsStoredInThePatientsFoto()
+        Ui.Run(Sub()
+                   AddPatient("Ana Souza", "")
+                   Dim f = Open("Ana Souza")
+                   Assert.False(f.btnApagar.Enabled)
+                   f.btnIniciar.PerformClick()
+                   Assert.True(f.btnCaptura.Enabled)
+                   f.btnCaptura.PerformClick()
+                   Assert.True(f.btnApagar.Enabled)
+                   Using photo = Image.FromStream(New MemoryStream(Stored("Ana Souza").Foto))
+                       Assert.Equal(New Size(640, 480), photo.Size)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Zoom1ShowsExamImage1()
+        Ui.Run(Sub()
+                   Dim png As New MemoryStream
+                   Using b As New Bitmap(30, 20)
+                       b.Save(png, Imaging.ImageFormat.Png)
+                   End Using
+                   AddPatient("Ana Souza", "", png.ToArray())
+                   Dim f = Open("Ana Souza")
+                   f.TabControl1.SelectedTab = f.TabPage3
+                   f.Button13.PerformClick()
+                   Assert.True(ATLAS.My.MyProject.Forms.Zoom1.Visible)
+                   Assert.Equal(New Size(30, 20), ATLAS.My.MyProject.Forms.Zoom1.PictureBox1.Image.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOpensEditaCadastroWhoseOkSavesTheEdit()
+        Ui.Run(Sub()
+                   AddPatient("Ana Souza", "")
+                   AddPatient("Bruno Lima", "")
+                   Dim f = Open("Bruno Lima")
+                   GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PacientesDataGridView, {EventArgs.Empty})
+                   Dim e = ATLAS.My.MyProject.Forms.EditaCadastro
+                   Assert.True(e.Visible)
+                   Assert.Equal("Bruno Lima", e.NOMETextBox.Text)
+                   e.PROFTextBox.Focus()
+                   e.PROFTextBox.Text = "Pintor"
+                   e.Button9.Focus()
+                   e.Button9.PerformClick()
+                   Assert.Equal("Pintor", Stored("Bruno Lima").PROF)
+                   Assert.Equal("Pintor", f.PROFTextBox.Text)
+               End Sub)
+    End Sub
+
+End Class
