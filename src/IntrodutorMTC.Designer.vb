@@ -23,6 +23,9 @@ Partial Class IntrodutorMTC
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btnAtlas = New System.Windows.Forms.Button
+        Me.btnSenha = New System.Windows.Forms.Button
+        Me.btnEditor = New System.Windows.Forms.Button
+        Me.btnAtivar = New System.Windows.Forms.Button
         Me.lbTrat = New System.Windows.Forms.Label
         Me.TextBoxTratamento = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -35,6 +38,33 @@ Partial Class IntrodutorMTC
         Me.btnAtlas.TabIndex = 2
         Me.btnAtlas.Text = "Atlas"
         Me.btnAtlas.UseVisualStyleBackColor = True
+        '
+        'btnSenha
+        '
+        Me.btnSenha.Location = New System.Drawing.Point(12, 70)
+        Me.btnSenha.Name = "btnSenha"
+        Me.btnSenha.Size = New System.Drawing.Size(130, 40)
+        Me.btnSenha.TabIndex = 4
+        Me.btnSenha.Text = "Alterar senha"
+        Me.btnSenha.UseVisualStyleBackColor = True
+        '
+        'btnEditor
+        '
+        Me.btnEditor.Location = New System.Drawing.Point(152, 70)
+        Me.btnEditor.Name = "btnEditor"
+        Me.btnEditor.Size = New System.Drawing.Size(130, 40)
+        Me.btnEditor.TabIndex = 5
+        Me.btnEditor.Text = "Editor"
+        Me.btnEditor.UseVisualStyleBackColor = True
+        '
+        'btnAtivar
+        '
+        Me.btnAtivar.Location = New System.Drawing.Point(292, 70)
+        Me.btnAtivar.Name = "btnAtivar"
+        Me.btnAtivar.Size = New System.Drawing.Size(130, 40)
+        Me.btnAtivar.TabIndex = 6
+        Me.btnAtivar.Text = "Ativar"
+        Me.btnAtivar.UseVisualStyleBackColor = True
         '
         'lbTrat
         '
@@ -66,6 +96,9 @@ Partial Class IntrodutorMTC
         Me.ClientSize = New System.Drawing.Size(1002, 136)
         Me.Controls.Add(Me.TextBoxTratamento)
         Me.Controls.Add(Me.lbTrat)
+        Me.Controls.Add(Me.btnAtivar)
+        Me.Controls.Add(Me.btnEditor)
+        Me.Controls.Add(Me.btnSenha)
         Me.Controls.Add(Me.btnAtlas)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -79,5 +112,8 @@ Partial Class IntrodutorMTC
     End Sub
     Friend WithEvents lbTrat As System.Windows.Forms.Label
     Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+    Friend WithEvents btnAtivar As System.Windows.Forms.Button
+    Friend WithEvents btnEditor As System.Windows.Forms.Button
+    Friend WithEvents btnSenha As System.Windows.Forms.Button
     Friend WithEvents btnAtlas As System.Windows.Forms.Button
 End Class

@@ -4,4 +4,16 @@ Public Class IntrodutorMTC
         FormATLAS_Sis.Show()
     End Sub
 
+    Private Sub btnSenha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSenha.Click
+        NovaSenhaMTC.Show()
+    End Sub
+
+    Private Sub btnEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditor.Click
+        SenhaEditor.Show()
+    End Sub
+
+    Private Sub btnAtivar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAtivar.Click
+        Emergencia.Show()
+    End Sub
+
 End Class
