@@ -26,6 +26,7 @@ Partial Class IntrodutorMTC
         Me.btnSenha = New System.Windows.Forms.Button
         Me.btnEditor = New System.Windows.Forms.Button
         Me.btnAtivar = New System.Windows.Forms.Button
+        Me.btnPacientes = New System.Windows.Forms.Button
         Me.lbTrat = New System.Windows.Forms.Label
         Me.TextBoxTratamento = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -66,6 +67,15 @@ Partial Class IntrodutorMTC
         Me.btnAtivar.Text = "Ativar"
         Me.btnAtivar.UseVisualStyleBackColor = True
         '
+        'btnPacientes
+        '
+        Me.btnPacientes.Location = New System.Drawing.Point(12, 20)
+        Me.btnPacientes.Name = "btnPacientes"
+        Me.btnPacientes.Size = New System.Drawing.Size(130, 40)
+        Me.btnPacientes.TabIndex = 0
+        Me.btnPacientes.Text = "Pacientes"
+        Me.btnPacientes.UseVisualStyleBackColor = True
+        '
         'lbTrat
         '
         Me.lbTrat.AutoSize = True
@@ -96,6 +106,7 @@ Partial Class IntrodutorMTC
         Me.ClientSize = New System.Drawing.Size(1002, 136)
         Me.Controls.Add(Me.TextBoxTratamento)
         Me.Controls.Add(Me.lbTrat)
+        Me.Controls.Add(Me.btnPacientes)
         Me.Controls.Add(Me.btnAtivar)
         Me.Controls.Add(Me.btnEditor)
         Me.Controls.Add(Me.btnSenha)
@@ -112,6 +123,7 @@ Partial Class IntrodutorMTC
     End Sub
     Friend WithEvents lbTrat As System.Windows.Forms.Label
     Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+    Friend WithEvents btnPacientes As System.Windows.Forms.Button
     Friend WithEvents btnAtivar As System.Windows.Forms.Button
     Friend WithEvents btnEditor As System.Windows.Forms.Button
     Friend WithEvents btnSenha As System.Windows.Forms.Button

@@ -16,4 +16,8 @@ Public Class IntrodutorMTC
         Emergencia.Show()
     End Sub
 
+    Private Sub btnPacientes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPacientes.Click
+        Paciente.Show()
+    End Sub
+
 End Class
