@@ -27,6 +27,7 @@ Partial Class IntrodutorMTC
         Me.btnEditor = New System.Windows.Forms.Button
         Me.btnAtivar = New System.Windows.Forms.Button
         Me.btnPacientes = New System.Windows.Forms.Button
+        Me.btnAgenda = New System.Windows.Forms.Button
         Me.lbTrat = New System.Windows.Forms.Label
         Me.TextBoxTratamento = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -76,6 +77,15 @@ Partial Class IntrodutorMTC
         Me.btnPacientes.Text = "Pacientes"
         Me.btnPacientes.UseVisualStyleBackColor = True
         '
+        'btnAgenda
+        '
+        Me.btnAgenda.Location = New System.Drawing.Point(152, 20)
+        Me.btnAgenda.Name = "btnAgenda"
+        Me.btnAgenda.Size = New System.Drawing.Size(130, 40)
+        Me.btnAgenda.TabIndex = 1
+        Me.btnAgenda.Text = "Agenda"
+        Me.btnAgenda.UseVisualStyleBackColor = True
+        '
         'lbTrat
         '
         Me.lbTrat.AutoSize = True
@@ -106,6 +116,7 @@ Partial Class IntrodutorMTC
         Me.ClientSize = New System.Drawing.Size(1002, 136)
         Me.Controls.Add(Me.TextBoxTratamento)
         Me.Controls.Add(Me.lbTrat)
+        Me.Controls.Add(Me.btnAgenda)
         Me.Controls.Add(Me.btnPacientes)
         Me.Controls.Add(Me.btnAtivar)
         Me.Controls.Add(Me.btnEditor)
@@ -123,6 +134,7 @@ Partial Class IntrodutorMTC
     End Sub
     Friend WithEvents lbTrat As System.Windows.Forms.Label
     Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+    Friend WithEvents btnAgenda As System.Windows.Forms.Button
     Friend WithEvents btnPacientes As System.Windows.Forms.Button
     Friend WithEvents btnAtivar As System.Windows.Forms.Button
     Friend WithEvents btnEditor As System.Windows.Forms.Button

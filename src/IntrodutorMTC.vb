@@ -20,4 +20,8 @@ Public Class IntrodutorMTC
         Paciente.Show()
     End Sub
 
+    Private Sub btnAgenda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAgenda.Click
+        Agenda.Show()
+    End Sub
+
 End Class
