@@ -1,6 +1,13 @@
 Partial Public Class Agenda
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        ' The code reads an empty DiaLabel1 or DiaLabel3 as a day with no row; under Mono a bound
+        ' control keeps the last row's value when its list becomes empty, so the stand-in clears it.
+        MonoEmptyLists.Follow(Me)
+    End Sub
+
     ''' <summary>
     ''' Validate commits the focused control's edit. EndEdit pushes each binding source's current
     ''' row into the DataSet before UpdateAll writes every changed table. Sala is then refilled to
@@ -18,7 +25,7 @@ Partial Public Class Agenda
     ''' Saves the same way as the Save button. A failed save does not stop the form from closing,
     ''' because the exception is caught and nothing cancels the close.
     ''' </summary>
-    Private Sub Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Try
             Me.Validate()
@@ -35,7 +42,7 @@ Partial Public Class Agenda
     ''' <summary>
     ''' Sala and Data are filled before the filter is set, so the filter applies to loaded rows.
     ''' </summary>
-    Private Sub Agenda_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Agenda_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.SalaTableAdapter.Fill(Me.Solvania_CADDataSet.Sala)
 
@@ -202,7 +209,7 @@ Partial Public Class Agenda
     ''' Data is refilled first so DiaLabel3 reflects stored rows. An empty DiaLabel3 is treated as
     ''' no Sala row, so one is added and saved at once, giving the group a record to edit.
     ''' </summary>
-    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
 
 
         Me.DataTableAdapter.Fill(Me.Solvania_CADDataSet.Data)
@@ -223,7 +230,7 @@ Partial Public Class Agenda
     ''' <summary>
     ''' Same steps as GroupBox1_Enter. An empty DiaLabel3 adds and saves a new Sala row.
     ''' </summary>
-    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox2.Enter
 
 
         Me.DataTableAdapter.Fill(Me.Solvania_CADDataSet.Data)
