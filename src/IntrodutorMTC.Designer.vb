@@ -28,6 +28,7 @@ Partial Class IntrodutorMTC
         Me.btnAtivar = New System.Windows.Forms.Button
         Me.btnPacientes = New System.Windows.Forms.Button
         Me.btnAgenda = New System.Windows.Forms.Button
+        Me.btnBusca = New System.Windows.Forms.Button
         Me.lbTrat = New System.Windows.Forms.Label
         Me.TextBoxTratamento = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -86,6 +87,15 @@ Partial Class IntrodutorMTC
         Me.btnAgenda.Text = "Agenda"
         Me.btnAgenda.UseVisualStyleBackColor = True
         '
+        'btnBusca
+        '
+        Me.btnBusca.Location = New System.Drawing.Point(432, 20)
+        Me.btnBusca.Name = "btnBusca"
+        Me.btnBusca.Size = New System.Drawing.Size(130, 40)
+        Me.btnBusca.TabIndex = 3
+        Me.btnBusca.Text = "Busca"
+        Me.btnBusca.UseVisualStyleBackColor = True
+        '
         'lbTrat
         '
         Me.lbTrat.AutoSize = True
@@ -116,6 +126,7 @@ Partial Class IntrodutorMTC
         Me.ClientSize = New System.Drawing.Size(1002, 136)
         Me.Controls.Add(Me.TextBoxTratamento)
         Me.Controls.Add(Me.lbTrat)
+        Me.Controls.Add(Me.btnBusca)
         Me.Controls.Add(Me.btnAgenda)
         Me.Controls.Add(Me.btnPacientes)
         Me.Controls.Add(Me.btnAtivar)
@@ -134,6 +145,7 @@ Partial Class IntrodutorMTC
     End Sub
     Friend WithEvents lbTrat As System.Windows.Forms.Label
     Friend WithEvents TextBoxTratamento As System.Windows.Forms.TextBox
+    Friend WithEvents btnBusca As System.Windows.Forms.Button
     Friend WithEvents btnAgenda As System.Windows.Forms.Button
     Friend WithEvents btnPacientes As System.Windows.Forms.Button
     Friend WithEvents btnAtivar As System.Windows.Forms.Button

@@ -24,4 +24,8 @@ Public Class IntrodutorMTC
         Agenda.Show()
     End Sub
 
+    Private Sub btnBusca_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBusca.Click
+        Busca_Pontos.Show()
+    End Sub
+
 End Class
