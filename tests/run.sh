@@ -23,7 +23,7 @@ fi
 dotnet build tests/ATLAS.Tests -nologo -v q || exit 1
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=$(mktemp)
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/ATLAS.Tests/bin/Debug/net48/ATLAS.Tests.dll -parallel none 2>&1 | tee "$out"
+timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/ATLAS.Tests/bin/Debug/net48/ATLAS.Tests.dll -parallel none 2>&1 | tee "$out"
 total=$(grep -oE 'Total: [0-9]+' "$out" | tail -1 | grep -oE '[0-9]+')
 bad=$(grep -oE '(Errors|Failed): [0-9]+' "$out" | awk -F': ' '{s+=$2} END {print s+0}')
 skipped=$(grep -oE 'Skipped: [0-9]+' "$out" | tail -1 | grep -oE '[0-9]+')

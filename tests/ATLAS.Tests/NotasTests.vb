@@ -38,12 +38,14 @@ Public Class NotasTests
                    Dim file = IO.Path.Combine(Ui.DataFolder, "nota.txt")
                    Dim text = "* INSÔNIA" & vbCrLf & vbCrLf & "C7, VC" & vbCrLf & Line
                    notas.RichTextBoxNOTA.Text = text
-                   Using Choose(notas.SaveFileDialog1, file)
+                   Using d As New Dialogs(), c = Choose(notas.SaveFileDialog1, file)
                        notas.btnSalvar.PerformClick()
+                       Console.WriteLine("SAVE MSG: " & String.Join("|", d.Texts))
                    End Using
                    notas.RichTextBoxNOTA.Text = "outra nota"
-                   Using Choose(notas.OpenFileDialog1, file)
+                   Using d As New Dialogs(), c = Choose(notas.OpenFileDialog1, file)
                        notas.Button2.PerformClick()
+                       Console.WriteLine("OPEN MSG: " & String.Join("|", d.Texts))
                    End Using
                    ' PrintLine ends the file with a line break.
                    Assert.Equal(text, notas.RichTextBoxNOTA.Text.TrimEnd(ControlChars.Cr, ControlChars.Lf))
@@ -80,12 +82,14 @@ Public Class NotasTests
     ''' <summary>Types the file name into the file dialog once it shows and presses its Save/Open button.</summary>
     Private Shared Function Choose(d As FileDialog, file As String) As Answer
         Dim all = BindingFlags.NonPublic Or BindingFlags.Instance
+        ' Mono's dialog starts in the folder it used last, which may be gone; a user would start here.
+        d.InitialDirectory = IO.Path.GetDirectoryName(file)
         Return New Answer(Function()
                               Dim form = CType(GetType(CommonDialog).GetField("form", all).GetValue(d), Form)
                               If form Is Nothing OrElse Not form.Visible Then Return False
                               CType(GetType(FileDialog).GetField("fileNameComboBox", all).GetValue(d), ComboBox).Text = file
                               CType(GetType(FileDialog).GetField("openSaveButton", all).GetValue(d), Button).PerformClick()
-                              Return True
+                              Return Not form.Visible
                           End Function)
     End Function
 
@@ -95,7 +99,10 @@ Public Class NotasTests
         Private ReadOnly Clock As New Timer With {.Interval = 30}
 
         Public Sub New(done As Func(Of Boolean))
-            AddHandler Clock.Tick, Sub() If done() Then Clock.Stop()
+            AddHandler Clock.Tick, Sub()
+                                       Clock.Stop()
+                                       If Not done() Then Clock.Start()
+                                   End Sub
             Clock.Start()
         End Sub
 

@@ -55,14 +55,16 @@ Public Class NovoCadastroTests
     <Fact>
     Public Sub ExamImageChosenFromABmpFileIsSavedWithThePatient()
         Ui.Run(Sub()
-                   Dim arquivo = IO.Path.Combine(Ui.DataFolder, "exame.bmp")
+                   Dim arquivo = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(Ui.DataFolder, "exames")).FullName, "exame.bmp")
                    Using imagem As New Bitmap(4, 3)
                        imagem.Save(arquivo, Imaging.ImageFormat.Bmp)
                    End Using
                    Dim novo = NewPatient("Maria")
                    novo.NascimentoTextBox.Focus()
                    novo.TabControl1.SelectedTab = novo.TabPage3
-                   ' The file dialog is answered as a user would: the file name typed, then Open.
+                   ' The file dialog is answered as a user would: the file name typed, then Open. Mono's dialog
+                   ' starts in the folder it used last, which may be gone; a user would start here.
+                   novo.OpenFileDialog1.InitialDirectory = Ui.DataFolder
                    Using clock As New Timer With {.Interval = 30, .Enabled = True}
                        AddHandler clock.Tick, Sub()
                                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.AcceptButton IsNot Nothing).ToList()
