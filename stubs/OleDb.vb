@@ -101,6 +101,10 @@ Namespace Global.System.Data.OleDb
                     create.ExecuteNonQuery()
                 End Using
             End If
+            ' Jet holds the relationships between tables; SQLite checks REFERENCES only once a connection asks.
+            Using foreignKeys As New SqliteCommand("PRAGMA foreign_keys = ON", Inner)
+                foreignKeys.ExecuteNonQuery()
+            End Using
         End Sub
 
         Public Overrides Sub Close()

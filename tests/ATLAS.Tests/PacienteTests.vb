@@ -74,18 +74,23 @@ Public Class PacienteTests
     End Sub
 
     <Fact>
-    Public Sub DeletedPatientIsWrittenWhenTheFormCloses()
+    Public Sub DeletedPatientIsWrittenWhenTheFormClosesUnlessItHasVisits()
         Ui.Run(Sub()
-                   AddPatient("Ana Souza", "")
+                   AddVisit(AddPatient("Ana Souza", ""))
                    AddPatient("Bruno Lima", "")
-                   Dim f = Open("Bruno Lima")
-                   Using New Dialogs(DialogResult.Yes)
-                       f.DelPACIENTE.PerformClick()
-                   End Using
-                   Assert.NotNull(Stored("Bruno Lima"))
-                   f.Close()
+                   For Each nome In {"Bruno Lima", "Ana Souza"}
+                       Dim f = Open(nome)
+                       Using New Dialogs(DialogResult.Yes)
+                           f.DelPACIENTE.PerformClick()
+                       End Using
+                       Assert.NotNull(Stored(nome))
+                       f.Close()
+                   Next
                    Assert.Null(Stored("Bruno Lima"))
                    Assert.NotNull(Stored("Ana Souza"))
+                   Dim visits As New solvania_CADDataSet.AtendimentosDataTable
+                   Call New AtendimentosTableAdapter().Fill(visits)
+                   Assert.Equal(1, visits.Count)
                End Sub)
     End Sub
 
