@@ -1,6 +1,7 @@
 Public Class Busca_Pontos
 
     Private Sub Busca_Pontos_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         Me.BuscaTableAdapter.Fill(Me.WelreVelv2DataSet.Busca)
     End Sub
 

@@ -5,6 +5,7 @@
 Public Class Busca_Tratamento
 
     Private Sub Busca_Tratamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         Me.BuscaTableAdapter.Fill(Me.WelreVelv2DataSet.Busca)
     End Sub
 

@@ -57,6 +57,7 @@ Partial Public Class EditaCadastro
     Friend WithEvents NovoATENDIMENTO As System.Windows.Forms.Button
 
     Private Sub EditaCadastro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         ' Both tables are loaded once when the form opens. The search below only filters these
         ' rows and does not query again.
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
@@ -193,10 +194,13 @@ Partial Public Class EditaCadastro
 
 
     Private Sub NovoATENDIMENTO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NovoATENDIMENTO.Click
-        Me.AtendimentosBindingSource.AddNew()
+        ' Mono's AddNew does not move to the new row.
+        Me.AtendimentosBindingSource.Position = Me.AtendimentosBindingSource.IndexOf(Me.AtendimentosBindingSource.AddNew())
         ' CStr(Now) formats the moment of creation with the current culture's date and time
         ' settings.
         Me.Data_atendimentoLabel2.Text = CStr(Now)
+        ' Under Mono the label does not carry the date into the visit, so it is set there.
+        Me.AtendimentosBindingSource.Current("Data atendimento") = Now()
         ' The new row is committed before saving. Otherwise UpdateAll would not see it as an added
         ' row.
         Me.AtendimentosBindingSource.EndEdit()

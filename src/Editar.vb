@@ -11,6 +11,7 @@ Public Class Editar
     End Sub
 
     Private Sub Editar_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         Me.PontosTableAdapter1.Fill(Me.WelreVelv2DataSet.Pontos)
 
     End Sub

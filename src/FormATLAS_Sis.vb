@@ -20,6 +20,7 @@ Public Class FormATLAS_Sis
     ''' The form opens in the dog view.
     ''' </summary>
     Private Sub ATLAS_pontos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         ' Under Mono a grid draws no text in a row lower than its font, so the rows are made to fit.
         Me.MeridianoGERALDataGridView1.RowTemplate.Height = 27
         Me.PontosDataGridView1.RowTemplate.Height = 27

@@ -12,6 +12,7 @@ Public Class ImprimirCadastro
     End Sub
 
     Private Sub ImprimirCadastro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         Me.PacientesTableAdapter.Fill(Me.Solvania_CADDataSet.Pacientes)
 
 
@@ -81,6 +82,8 @@ Public Class ImprimirCadastro
         Try
             'Set page settings for the document
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            ' Mono's print and preview dialogs leave their own controller on the document.
+            PrintDocument1.PrintController = New StandardPrintController
             'Get the string to print from the user text
             StringToPrint = RichTextBox1.Text
             'Setup Preview Dialog
@@ -97,6 +100,7 @@ Public Class ImprimirCadastro
         Try
             'Set page settings for the document
             PrintDocument1.DefaultPageSettings = PrintPageSettings
+            PrintDocument1.PrintController = New StandardPrintController
             'Get the string to print from the user text
             StringToPrint = RichTextBox1.Text
 

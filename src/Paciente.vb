@@ -28,6 +28,7 @@ Partial Public Class Paciente
 
     'Pacientes Atendimento
     Private Sub Paciente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoEmptyLists.Follow(Me)
         'Carrega dados para o form Paciente
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
         Me.PacientesTableAdapter.Fill(Me.Solvania_CADDataSet.Pacientes)

@@ -1,7 +1,8 @@
 ' Stand-in for what the .NET Framework's Windows Forms data binding does and Mono's does not: it formats an
 ' empty column (DBNull) for a picture or a check box, and a Yes/No (Boolean) column for a check box's
-' CheckState, as the forms' bindings expect. Mono's Binding converts through TypeDescriptor's converters, so
-' registering these two at the start is enough; nothing else changes.
+' CheckState, as the forms' bindings expect, and an empty picture column in a grid's picture cell. Mono's Binding
+' and grid cells convert through TypeDescriptor's converters, so registering these three at the start is enough;
+' nothing else changes.
 Imports System.ComponentModel
 Imports System.Globalization
 
@@ -13,6 +14,7 @@ Friend Module MonoBindings
         registered = True
         TypeDescriptor.AddAttributes(GetType(DBNull), New TypeConverterAttribute(GetType(DBNullConverter)))
         TypeDescriptor.AddAttributes(GetType(CheckState), New TypeConverterAttribute(GetType(CheckStateConverter)))
+        TypeDescriptor.AddAttributes(GetType(Image), New TypeConverterAttribute(GetType(ImageConverter)))
     End Sub
 
     Private Class DBNullConverter
@@ -27,6 +29,16 @@ Friend Module MonoBindings
             If destinationType Is GetType(String) Then Return ""
             If Not destinationType.IsValueType Then Return Nothing
             Return MyBase.ConvertTo(context, culture, value, destinationType)
+        End Function
+    End Class
+
+    ''' <summary>A grid's picture cell shows no picture for an empty column.</summary>
+    Private Class ImageConverter
+        Inherits System.Drawing.ImageConverter
+
+        Public Overrides Function ConvertFrom(ByVal context As ITypeDescriptorContext, ByVal culture As CultureInfo, ByVal value As Object) As Object
+            If value Is DBNull.Value Then Return Nothing
+            Return MyBase.ConvertFrom(context, culture, value)
         End Function
     End Class
 

@@ -1,12 +1,14 @@
 ' Stand-in for what the .NET Framework's data binding does and Mono's does not when a BindingSource's list
 ' becomes empty (a filter that matches no row, a parent row with no child rows): the controls bound to it show
 ' the empty value, and a BindingSource over a relation of it shows no child rows. Mono leaves the last row's
-' values in the controls and keeps the last parent row's children.
+' values in the controls and keeps the last parent row's children. It also starts a child list at its first row
+' when its parent row changes, as .NET does: Mono keeps the child's position, and its grid then fails on a
+' shorter child list.
 Imports System.ComponentModel
 
 Friend Module MonoEmptyLists
 
-    ''' <summary>Makes every BindingSource that the form's controls are bound to follow an empty list.</summary>
+    ''' <summary>Makes every BindingSource that the form's controls are bound to follow an empty list and a new parent row.</summary>
     Public Sub Follow(ByVal form As Control)
         Dim sources = Bindings(form).Select(Function(b) TryCast(b.DataSource, BindingSource)).Where(Function(s) s IsNot Nothing).Distinct().ToList()
         For Each source In sources
@@ -20,9 +22,15 @@ Friend Module MonoEmptyLists
                                              Next
                                              For Each b In Bindings(form).Where(Function(x) x.DataSource Is list)
                                                  Dim p = TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
-                                                 p.SetValue(b.Control, If(p.PropertyType Is GetType(String), "", If(p.PropertyType Is GetType(CheckState), CheckState.Indeterminate, Nothing)))
+                                                 p.SetValue(b.Control, If(p.PropertyType Is GetType(String), "", If(p.PropertyType Is GetType(CheckState), CObj(CheckState.Indeterminate), Nothing)))
                                              Next
                                          End Sub
+            ' CurrentChanged comes before the child BindingSources read their new list.
+            AddHandler list.CurrentChanged, Sub(sender, e)
+                                                For Each child In sources.Where(Function(s) s.DataSource Is list)
+                                                    child.Position = 0
+                                                Next
+                                            End Sub
         Next
     End Sub
 

@@ -20,17 +20,12 @@ Public Class CadastroTests
     <Fact>
     Public Sub PrintRecordShowsTheSearchedPatientsSummary()
         Ui.Run(Sub()
-                   ' Mono's Binding cannot show a null Foto in the form's PictureBox (it throws InvalidCastException), so both have one.
-                   Dim photo As New IO.MemoryStream
-                   Using b As New Bitmap(2, 2)
-                       b.Save(photo, Imaging.ImageFormat.Png)
-                   End Using
                    Dim ds As New solvania_CADDataSet
                    Dim ana = ds.Pacientes.NewPacientesRow()
-                   ana.NOME = "Ana Lima" : ana.CIDADE = "Natal" : ana.Nascimento = "01/02/1980" : ana.Foto = photo.ToArray()
+                   ana.NOME = "Ana Lima" : ana.CIDADE = "Natal" : ana.Nascimento = "01/02/1980"
                    ds.Pacientes.AddPacientesRow(ana)
                    Dim bia = ds.Pacientes.NewPacientesRow()
-                   bia.NOME = "Beatriz Souza" : bia.CIDADE = "Recife" : bia.Nascimento = "03/04/1990" : bia.PROF = "Professora" : bia.Foto = photo.ToArray()
+                   bia.NOME = "Beatriz Souza" : bia.CIDADE = "Recife" : bia.Nascimento = "03/04/1990" : bia.PROF = "Professora"
                    ds.Pacientes.AddPacientesRow(bia)
                    Call New PacientesTableAdapter().Update(ds)
 
@@ -42,6 +37,10 @@ Public Class CadastroTests
                    Assert.Contains("PROFISSÃO: Professora", text)
                    Assert.Contains("CIDADE: Recife", text)
                    Assert.DoesNotContain("Natal", text)
+                   ' The patient grid, whose Foto column is empty, is drawn.
+                   Using screen As New Bitmap(form.PacientesDataGridView.Width, form.PacientesDataGridView.Height)
+                       form.PacientesDataGridView.DrawToBitmap(screen, New Rectangle(Point.Empty, screen.Size))
+                   End Using
                End Sub)
     End Sub
 

@@ -5,7 +5,7 @@ Public Class NotasTests
     Private Const Line As String = "---------------------------------------------------"
 
     <Fact>
-    Public Sub ChosenDiseasesAreAddedToTheNotePad()
+    Public Sub ChosenDiseasesAreAddedToTheNotePadAndNoMatchHandsNone()
         Ui.Run(Sub()
                    Dim ds As New welreVelv2DataSet
                    ds.Busca.AddBuscaRow("Gripe", "febre", "IG4, P7", Nothing, Nothing, Nothing)
@@ -27,6 +27,10 @@ Public Class NotasTests
                    notas.btnAdd.PerformClick()
                    Assert.Equal("* INSÔNIA" & vbCrLf & vbCrLf & "C7, VC" & vbCrLf & Line & vbCrLf & vbCrLf &
                                 "* GRIPE" & vbCrLf & vbCrLf & "IG4, P7" & vbCrLf & Line & vbCrLf & vbCrLf, notas.RichTextBoxNOTA.Text)
+                   busca.TextBox1.Text = "xyz"
+                   busca.Button1.PerformClick()
+                   Assert.Equal("", notas.lbDoença.Text)
+                   Assert.Equal("", notas.TextBoxTratamento.Text)
                End Sub)
     End Sub
 

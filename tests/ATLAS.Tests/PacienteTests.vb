@@ -18,10 +18,11 @@ Public Class PacienteTests
         Return a.GetData().First(Function(x) x.NOME = nome).Código_do_Paciente
     End Function
 
-    Private Shared Sub AddVisit(ByVal paciente As Integer)
+    Private Shared Sub AddVisit(ByVal paciente As Integer, Optional ByVal sintoma As String = Nothing)
         Dim t As New solvania_CADDataSet.AtendimentosDataTable
         Dim r = t.NewAtendimentosRow()
         r.Data_atendimento = Today
+        If sintoma IsNot Nothing Then r.SintomaHoje = sintoma
         r("Cód Relaciona com Paciente") = paciente
         t.AddAtendimentosRow(r)
         Call New AtendimentosTableAdapter().Update(t.Select())
@@ -29,6 +30,18 @@ Public Class PacienteTests
 
     Private Shared Function Stored(ByVal nome As String) As solvania_CADDataSet.PacientesRow
         Return New PacientesTableAdapter().GetData().FirstOrDefault(Function(x) x.NOME = nome)
+    End Function
+
+    Private Shared Function Visits() As solvania_CADDataSet.AtendimentosDataTable
+        Dim t As New solvania_CADDataSet.AtendimentosDataTable
+        Call New AtendimentosTableAdapter().Fill(t)
+        Return t
+    End Function
+
+    ' Opens EditaCadastro as a double-click in Paciente's list does.
+    Private Shared Function Edit(ByVal f As Paciente) As EditaCadastro
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PacientesDataGridView, {EventArgs.Empty})
+        Return ATLAS.My.MyProject.Forms.EditaCadastro
     End Function
 
     Private Shared Function Listed(ByVal f As Paciente) As String()
@@ -88,9 +101,7 @@ Public Class PacienteTests
                    Next
                    Assert.Null(Stored("Bruno Lima"))
                    Assert.NotNull(Stored("Ana Souza"))
-                   Dim visits As New solvania_CADDataSet.AtendimentosDataTable
-                   Call New AtendimentosTableAdapter().Fill(visits)
-                   Assert.Equal(1, visits.Count)
+                   Assert.Equal(1, Visits().Count)
                End Sub)
     End Sub
 
@@ -141,21 +152,44 @@ Public Class PacienteTests
     End Sub
 
     <Fact>
-    Public Sub DoubleClickOpensEditaCadastroWhoseOkSavesTheEdit()
+    Public Sub DoubleClickOpensEditaCadastroWhoseNewVisitAndOkAreSaved()
         Ui.Run(Sub()
                    AddPatient("Ana Souza", "")
                    AddPatient("Bruno Lima", "")
                    Dim f = Open("Bruno Lima")
-                   GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PacientesDataGridView, {EventArgs.Empty})
-                   Dim e = ATLAS.My.MyProject.Forms.EditaCadastro
+                   Dim e = Edit(f)
                    Assert.True(e.Visible)
                    Assert.Equal("Bruno Lima", e.NOMETextBox.Text)
+                   e.TabControl1.SelectedTab = e.TabPage2
+                   e.NovoATENDIMENTO.PerformClick()
+                   Dim visita = Assert.Single(Visits())
+                   Assert.Equal(Stored("Bruno Lima").Código_do_Paciente, visita.Cód_Relaciona_com_Paciente)
+                   Assert.Equal(Today, visita.Data_atendimento.Date)
+                   e.TabControl1.SelectedTab = e.TabPage1
                    e.PROFTextBox.Focus()
                    e.PROFTextBox.Text = "Pintor"
                    e.Button9.Focus()
                    e.Button9.PerformClick()
                    Assert.Equal("Pintor", Stored("Bruno Lima").PROF)
                    Assert.Equal("Pintor", f.PROFTextBox.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MovingFromALaterVisitToAPatientWithFewerOrNoVisitsShowsTheirs()
+        Ui.Run(Sub()
+                   AddPatient("Caio Reis", "")
+                   AddVisit(AddPatient("Bia Lopes", ""), "b1")
+                   Dim ana = AddPatient("Ana Souza", "")
+                   AddVisit(ana, "a1") : AddVisit(ana, "a2") : AddVisit(ana, "a3")
+                   Dim f = Open("Ana Souza")
+                   f.TabControl1.SelectedTab = f.TabPage2
+                   f.Button7.PerformClick()
+                   Assert.Equal("a3", f.SintomaHojeTextBox.Text)
+                   f.Button11.PerformClick()
+                   Assert.Equal("b1", f.SintomaHojeTextBox.Text)
+                   f.Button11.PerformClick()
+                   Assert.Equal("", f.SintomaHojeTextBox.Text)
                End Sub)
     End Sub
 
