@@ -3,7 +3,8 @@
 ' the empty value, and a BindingSource over a relation of it shows no child rows. Mono leaves the last row's
 ' values in the controls and keeps the last parent row's children. It also starts a child list at its first row
 ' when its parent row changes, as .NET does: Mono keeps the child's position, and its grid then fails on a
-' shorter child list.
+' shorter child list. After a delete the row that took the deleted row's place is current, as on .NET: Mono's
+' grid moves the list one row further.
 Imports System.ComponentModel
 
 Friend Module MonoEmptyLists
@@ -14,6 +15,8 @@ Friend Module MonoEmptyLists
         For Each source In sources
             Dim list = source
             AddHandler list.ListChanged, Sub(sender, e)
+                                             ' Mono's grid moves on from a deleted current row one row too far.
+                                             If e.ListChangedType = ListChangedType.ItemDeleted AndAlso list.Position = e.NewIndex + 1 Then list.Position = e.NewIndex
                                              If list.Count > 0 Then Return
                                              ' A child BindingSource reads its list again (EndInit), now from no parent row.
                                              For Each child In sources.Where(Function(s) s.DataSource Is list)

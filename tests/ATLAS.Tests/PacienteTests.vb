@@ -91,15 +91,26 @@ Public Class PacienteTests
         Ui.Run(Sub()
                    AddVisit(AddPatient("Ana Souza", ""))
                    AddPatient("Bruno Lima", "")
+                   AddPatient("Carla Dias", "")
+                   Dim f = Open("Carla Dias")
+                   Assert.Equal(0, f.PacientesBindingSource.Position)
+                   ' The row that takes the deleted one's place is shown, as the grid highlights it.
                    For Each nome In {"Bruno Lima", "Ana Souza"}
-                       Dim f = Open(nome)
                        Using New Dialogs(DialogResult.Yes)
                            f.DelPACIENTE.PerformClick()
                        End Using
-                       Assert.NotNull(Stored(nome))
-                       f.Close()
+                       Assert.Equal(nome, f.Label1.Text)
+                       Assert.Equal(nome, f.PacientesDataGridView.CurrentRow.Cells(0).Value)
                    Next
+                   Assert.NotNull(Stored("Carla Dias"))
+                   f.Close()
+                   Assert.Null(Stored("Carla Dias"))
                    Assert.Null(Stored("Bruno Lima"))
+                   f = Open("Ana Souza")
+                   Using New Dialogs(DialogResult.Yes)
+                       f.DelPACIENTE.PerformClick()
+                   End Using
+                   f.Close()
                    Assert.NotNull(Stored("Ana Souza"))
                    Assert.Equal(1, Visits().Count)
                End Sub)
