@@ -22,8 +22,8 @@ Partial Public Class Agenda
     End Sub
 
     ''' <summary>
-    ''' Saves the same way as the Save button. A failed save does not stop the form from closing,
-    ''' because the exception is caught and nothing cancels the close.
+    ''' Saves the same way as the Save button. A failed save is reported, and the close is
+    ''' cancelled unless the user chooses to close anyway.
     ''' </summary>
     Private Sub Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
@@ -34,7 +34,9 @@ Partial Public Class Agenda
             Me.TableAdapterManager.UpdateAll(Me.Solvania_CADDataSet)
             Me.SalaTableAdapter.Fill(Me.Solvania_CADDataSet.Sala)
         Catch ex As Exception
-
+            If MsgBox(ex.Message & vbNewLine & vbNewLine & "Deseja fechar mesmo assim?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.No Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
@@ -76,7 +78,7 @@ Partial Public Class Agenda
 
     ''' <summary>
     ''' Refreshes Data, saves pending edits while the previous day is still filtered, then moves the
-    ''' filter to the chosen day. A failed save is ignored so the new date still loads.
+    ''' filter to the chosen day. A failed save is reported and the new date still loads.
     ''' </summary>
     Private Sub MonthCalendar1_DateSelected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         Me.DataTableAdapter.Fill(Me.Solvania_CADDataSet.Data)
@@ -89,7 +91,7 @@ Partial Public Class Agenda
             Me.TableAdapterManager.UpdateAll(Me.Solvania_CADDataSet)
             Me.SalaTableAdapter.Fill(Me.Solvania_CADDataSet.Sala)
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "ATENÇÃO")
         End Try
 
 
