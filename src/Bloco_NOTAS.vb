@@ -42,7 +42,7 @@ Public Class Bloco_NOTAS
             Dim FILE_NAME As String = OpenFileDialog1.FileName
             Try
                 Dim streamReader As System.IO.FileStream = _
-                        New System.IO.FileStream(FILE_NAME, System.IO.FileMode.Open)
+                        New System.IO.FileStream(FILE_NAME, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 ' Loading as plain text replaces the whole note rather than appending to it.
                 RichTextBoxNOTA.LoadFile(streamReader, _
                    RichTextBoxStreamType.PlainText)
