@@ -30,7 +30,8 @@ Public Class Editar
                 ' first, so rows are not duplicated.
                 Me.PontosTableAdapter1.Fill(Me.WelreVelv2DataSet.Pontos)
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox("Não foi possível salvar as alterações." & Chr(13) & Chr(10) & ex.Message, MsgBoxStyle.Critical, "ERRO")
         End Try
     End Sub
 
@@ -60,9 +61,10 @@ Public Class Editar
     End Sub
     Private Sub carregaDadosPONTOS(ByVal Nome As String)
         PontosBindingSource1.DataSource = Me.WelreVelv2DataSet.Pontos
-        ' Single quotes are doubled so a typed quote cannot end the filter string. Empty text
+        ' Single quotes are doubled so a typed quote cannot end the filter string, and brackets
+        ' and wildcards are enclosed in brackets so they match literally. Empty text
         ' gives '%%', which matches every row.
-        PontosBindingSource1.Filter = "ponto LIKE'%" & Replace(Nome, "'", "''") & "%'"
+        PontosBindingSource1.Filter = "ponto LIKE'%" & ImprimirCadastro.EscapeLikeValue(Nome) & "%'"
         PontosDataGridView.DataSource = PontosBindingSource1
 
     End Sub

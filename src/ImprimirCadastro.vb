@@ -43,7 +43,7 @@ Public Class ImprimirCadastro
     ''' ] * % are wrapped in brackets. For example, 50% becomes 50[%]. Nothing becomes an empty
     ''' string, so the filter matches every row.
     ''' </summary>
-    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+    Friend Shared Function EscapeLikeValue(ByVal value As String) As String
         If value Is Nothing Then Return ""
         Dim sb As New System.Text.StringBuilder()
         For Each ch As Char In value

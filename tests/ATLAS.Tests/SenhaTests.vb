@@ -89,6 +89,8 @@ Public Class SenhaTests
                    Next
                    Dim editar = ATLAS.My.MyProject.Forms.Editar
                    editar.Show()
+                   editar.TextBox1.Text = "[P1]"
+                   Assert.Empty(editar.PontosDataGridView.Rows.Cast(Of DataGridViewRow)())
                    editar.TextBox1.Text = "P"
                    Assert.Equal({"P1", "P7"}, editar.PontosDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
 
