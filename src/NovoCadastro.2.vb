@@ -145,7 +145,9 @@ Partial Public Class NovoCadastro
         ' keeps the file open for as long as the image exists.
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
+            Dim imagemAnterior As Image = Imagem_de_EXAMESPictureBox.Image
             Imagem_de_EXAMESPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             ' Under Mono EndEdit does not take the picture box's image into the patient row;
             ' WriteValue does.
             Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
@@ -155,7 +157,9 @@ Partial Public Class NovoCadastro
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
+            Dim imagemAnterior As Image = Imagem_de_EXAMES_02PictureBox.Image
             Imagem_de_EXAMES_02PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
@@ -163,7 +167,9 @@ Partial Public Class NovoCadastro
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         OpenFileDialog1.Filter = "bitmaps(*.bmp)|*.bmp|(*.jpg)|*.jpg"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
+            Dim imagemAnterior As Image = Imagem_de_EXAMES_03PictureBox.Image
             Imagem_de_EXAMES_03PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
