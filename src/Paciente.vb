@@ -71,7 +71,8 @@ Partial Public Class Paciente
             PacientesBindingSource.EndEdit()
             AtendimentosBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.Solvania_CADDataSet)
-        Catch
+        Catch ex As Exception
+            MsgBox("Não foi possível salvar os dados: " & ex.Message, , "ATENÇÃO")
         End Try
 
     End Sub
@@ -114,7 +115,7 @@ Partial Public Class Paciente
                  MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
             ' This only marks the row deleted in the DataSet. The database delete is sent by
             ' UpdateAll, on close or after a photo capture.
-            PacientesBindingSource.RemoveCurrent()
+            If PacientesBindingSource.Current IsNot Nothing Then PacientesBindingSource.RemoveCurrent()
 
         End If
 
@@ -127,8 +128,9 @@ Partial Public Class Paciente
         PacientesBindingSource.Position = 0
         PacientesBindingSource.DataSource = Solvania_CADDataSet.Pacientes
         ' Apostrophes are doubled to escape them inside the filter literal: D'Ávila becomes
-        ' 'D''Ávila'. The % on both sides makes the search match any part of the name.
-        PacientesBindingSource.Filter = "nome LIKE'%" & Replace(Nome, "'", "''") & "%'"
+        ' 'D''Ávila', and [ ] * % are wrapped in brackets. The % on both sides makes the search
+        ' match any part of the name.
+        PacientesBindingSource.Filter = "nome LIKE'%" & ImprimirCadastro.EscapeLikeValue(Nome) & "%'"
         PacientesDataGridView.DataSource = PacientesBindingSource
 
     End Sub
@@ -138,7 +140,7 @@ Partial Public Class Paciente
         PacientesBindingSource.Position = 0
         PacientesBindingSource.DataSource = Solvania_CADDataSet.Pacientes
         ' Same escaping and substring match as the name search, applied to QUEIXA1.
-        PacientesBindingSource.Filter = "QUEIXA1 LIKE'%" & Replace(Queixa, "'", "''") & "%'"
+        PacientesBindingSource.Filter = "QUEIXA1 LIKE'%" & ImprimirCadastro.EscapeLikeValue(Queixa) & "%'"
 
         PacientesDataGridView.DataSource = PacientesBindingSource
     End Sub

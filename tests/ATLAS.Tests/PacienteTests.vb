@@ -61,7 +61,7 @@ Public Class PacienteTests
         Ui.Run(Sub()
                    AddPatient("Ana Souza", "dor de cabeça")
                    AddPatient("Bruno Lima", "dor d'alma")
-                   AddPatient("Carla Dias", "insônia")
+                   AddPatient("Carla Dias", "insônia [leve]")
                    Dim f = Open("Ana Souza")
                    Assert.Equal(3, Listed(f).Length)
                    f.RadioButton1.Checked = True
@@ -72,6 +72,14 @@ Public Class PacienteTests
                    Assert.Equal({"Bruno Lima"}, Listed(f))
                    f.TextBoxBUSCA.Text = "dor"
                    Assert.Equal(2, Listed(f).Length)
+                   f.TextBoxBUSCA.Text = "[leve]"
+                   Assert.Equal({"Carla Dias"}, Listed(f))
+                   ' Deleting when the search found no patient deletes nothing.
+                   f.TextBoxBUSCA.Text = "febre"
+                   Using New Dialogs(DialogResult.Yes)
+                       f.DelPACIENTE.PerformClick()
+                   End Using
+                   Assert.Empty(Listed(f))
                End Sub)
     End Sub
 
@@ -107,10 +115,11 @@ Public Class PacienteTests
                    Assert.Null(Stored("Carla Dias"))
                    Assert.Null(Stored("Bruno Lima"))
                    f = Open("Ana Souza")
-                   Using New Dialogs(DialogResult.Yes)
+                   Using d As New Dialogs(DialogResult.Yes)
                        f.DelPACIENTE.PerformClick()
+                       f.Close()
+                       Assert.StartsWith("Não foi possível salvar os dados: ", d.Texts(1))
                    End Using
-                   f.Close()
                    Assert.NotNull(Stored("Ana Souza"))
                    Assert.Equal(1, Visits().Count)
                End Sub)
