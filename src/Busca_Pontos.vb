@@ -6,8 +6,8 @@ Public Class Busca_Pontos
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
-        ' As in Editar: quotes doubled, empty text matches every disease.
-        BuscaBindingSource.Filter = "Doença LIKE '%" & Replace(TextBox1.Text, "'", "''") & "%'"
+        ' As in Editar: the text is taken literally, and empty text matches every disease.
+        BuscaBindingSource.Filter = "Doença LIKE '%" & ImprimirCadastro.EscapeLikeValue(TextBox1.Text) & "%'"
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

@@ -71,8 +71,9 @@ Partial Public Class EditaCadastro
     Private Sub carregaDadosNOME(ByVal Nome As String)
         PacientesBindingSource.DataSource = Me.Solvania_CADDataSet.Pacientes()
         ' Single quotes are doubled so a name containing an apostrophe still forms a valid filter
-        ' expression. An empty search gives LIKE '%%', which matches every patient with a name.
-        PacientesBindingSource.Filter = "nome LIKE'%" + Replace(Nome, "'", "''") + "%'"
+        ' expression, and [ ] * % are wrapped in brackets. An empty search gives LIKE '%%', which
+        ' matches every patient with a name.
+        PacientesBindingSource.Filter = "nome LIKE'%" + ImprimirCadastro.EscapeLikeValue(Nome) + "%'"
         PacientesDataGridView.DataSource = PacientesBindingSource
     End Sub
 
@@ -139,10 +140,12 @@ Partial Public Class EditaCadastro
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            Dim imagemAnterior As Image = Me.Imagem_de_EXAMESPictureBox.Image
             ' Image.FromFile keeps the chosen file open for as long as this image is alive, so the
             ' file stays locked while it is shown.
             ' Mono's EndEdit does not read the bound controls, so the picture is handed to the row here.
             Me.Imagem_de_EXAMESPictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Me.Imagem_de_EXAMESPictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
@@ -152,7 +155,9 @@ Partial Public Class EditaCadastro
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            Dim imagemAnterior As Image = Me.Imagem_de_EXAMES_02PictureBox.Image
             Me.Imagem_de_EXAMES_02PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Me.Imagem_de_EXAMES_02PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
@@ -162,7 +167,9 @@ Partial Public Class EditaCadastro
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
+            Dim imagemAnterior As Image = Me.Imagem_de_EXAMES_03PictureBox.Image
             Me.Imagem_de_EXAMES_03PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+            If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Me.Imagem_de_EXAMES_03PictureBox.DataBindings("Image").WriteValue()
         End If
     End Sub
