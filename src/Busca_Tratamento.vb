@@ -11,7 +11,7 @@ Public Class Busca_Tratamento
 
     Private Sub TextBoxBUSCA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxBUSCA.TextChanged
         ' The typed text is taken literally: a quote is doubled, and [ ] * % are wrapped in brackets.
-        BuscaBindingSource.Filter = "[Doença] LIKE '%" + System.Text.RegularExpressions.Regex.Replace(TextBoxBUSCA.Text, "[\[\]*%]", "[$0]").Replace("'", "''") + "%'"
+        BuscaBindingSource.Filter = "[Doença] LIKE '%" + ImprimirCadastro.EscapeLikeValue(TextBoxBUSCA.Text) + "%'"
     End Sub
 
 End Class
