@@ -18,8 +18,7 @@ Public Class Editar
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Try
-            Dim variavel As Integer = MsgBox("Tem certeza que deseja alterar o conteúdo?", MsgBoxStyle.YesNo, "ATENÇÃO")
-            If variavel = MsgBoxResult.Yes Then
+            If MsgBox("Tem certeza que deseja alterar o conteúdo?", MsgBoxStyle.YesNo, "ATENÇÃO") = MsgBoxResult.Yes Then
                 ' Validate pushes the focused text box's value into the binding, and EndEdit then
                 ' commits it to the row, so UpdateAll sees the last edit.
                 Me.Validate()
