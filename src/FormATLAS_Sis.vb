@@ -25,7 +25,6 @@ Public Class FormATLAS_Sis
         Me.MeridianoGERALDataGridView1.RowTemplate.Height = 27
         Me.PontosDataGridView1.RowTemplate.Height = 27
         Me.PontosTableAdapter.Fill(Me.WelreVelv2DataSet.Pontos)
-        Me.PontosTableAdapter.Fill(Me.WelreVelv2DataSet.Pontos)
         Me.MeridianoGERALTableAdapter.Fill(Me.WelreVelv2DataSet.MeridianoGERAL)
         ' Under Mono, too: a BindingSource drops a relation DataMember set while its parent is still
         ' initializing (InitializeComponent), and a grid maps its columns only when it is bound, so
