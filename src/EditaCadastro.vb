@@ -214,8 +214,10 @@ Partial Public Class EditaCadastro
         ' The new visit is stored right away, without waiting for the save button.
         Me.TableAdapterManager.UpdateAll(Me.Solvania_CADDataSet)
         ' Refilling reloads the visits from the database, so the table shows the rows as stored
-        ' after the insert.
+        ' after the insert. It also moves back to the first visit, so the new one, stored last, is
+        ' made current again.
         Me.AtendimentosTableAdapter.Fill(Me.Solvania_CADDataSet.Atendimentos)
+        Me.AtendimentosBindingSource.MoveLast()
     End Sub
 
 End Class

@@ -175,16 +175,19 @@ Public Class PacienteTests
     Public Sub DoubleClickOpensEditaCadastroWhoseNewVisitAndOkAreSaved()
         Ui.Run(Sub()
                    AddPatient("Ana Souza", "")
-                   AddPatient("Bruno Lima", "")
+                   AddVisit(AddPatient("Bruno Lima", ""), "b1")
                    Dim f = Open("Bruno Lima")
                    Dim e = Edit(f)
                    Assert.True(e.Visible)
                    Assert.Equal("Bruno Lima", e.NOMETextBox.Text)
                    e.TabControl1.SelectedTab = e.TabPage2
                    e.NovoATENDIMENTO.PerformClick()
-                   Dim visita = Assert.Single(Visits())
+                   Dim visita = Visits().Single(Function(v) v.IsSintomaHojeNull())
                    Assert.Equal(Stored("Bruno Lima").Código_do_Paciente, visita.Cód_Relaciona_com_Paciente)
                    Assert.Equal(Today, visita.Data_atendimento.Date)
+                   ' What is typed next goes into the new visit, not into the one before it.
+                   e.SintomaHojeTextBox.Focus()
+                   e.SintomaHojeTextBox.Text = "b2"
                    e.TabControl1.SelectedTab = e.TabPage1
                    e.PROFTextBox.Focus()
                    e.PROFTextBox.Text = "Pintor"
@@ -192,6 +195,7 @@ Public Class PacienteTests
                    e.Button9.PerformClick()
                    Assert.Equal("Pintor", Stored("Bruno Lima").PROF)
                    Assert.Equal("Pintor", f.PROFTextBox.Text)
+                   Assert.Equal({"b1", "b2"}, Visits().Select(Function(v) v.SintomaHoje).OrderBy(Function(x) x))
                End Sub)
     End Sub
 
